@@ -15,7 +15,7 @@ namespace AxGdPicturePro5
         /// Set only by AttachInterfaces; it stays null until the COM control is created and
         /// attached, and every member below throws InvalidActiveXStateException while it is null.
         /// </summary>
-        private _GdViewer ocx;
+        private GdViewer___v0 ocx;
         /// <summary>
         /// Receives the COM event calls and hands them back to this control's Raise methods; it is
         /// created in CreateSink.
@@ -1846,7 +1846,7 @@ namespace AxGdPicturePro5
         {
             try
             {
-                ocx = (_GdViewer)GetOcx();
+                ocx = (GdViewer___v0)GetOcx();
             }
             catch (Exception)
             {
@@ -2030,119 +2030,4 @@ namespace AxGdPicturePro5
 
     [System.Runtime.InteropServices.ComVisible(true)]
     public delegate void __GdViewer_DataReceivedEventHandler(object sender, __GdViewer_DataReceivedEvent e);
-}
-namespace AxGdPicturePro5
-{
-    /// <summary>
-    /// Implements the COM source interface through explicit methods only (ClassInterfaceType.None),
-    /// and translates each COM callback into a managed event on the parent.
-    /// </summary>
-    [System.Runtime.InteropServices.ComVisible(true)]
-    [System.Runtime.InteropServices.ClassInterface(System.Runtime.InteropServices.ClassInterfaceType.None)]
-    public class AxGdViewerEventMulticaster : GdPicturePro5.__GdViewer
-    {
-        private AxGdViewer parent;
-        /// <summary>
-        /// Holds a strong reference to the parent control for as long as the COM connection keeps
-        /// this object alive.
-        /// </summary>
-        public AxGdViewerEventMulticaster(AxGdViewer parent)
-        {
-            this.parent = parent;
-        }
-        public virtual void PaintControl()
-        {
-            parent.RaiseOnPaintControl(parent, new System.EventArgs());
-        }
-        public virtual void ResizeControl()
-        {
-            parent.RaiseOnResizeControl(parent, new System.EventArgs());
-        }
-        public virtual void MouseUpControl(int Button, int Shift, int x, int y)
-        {
-            parent.RaiseOnMouseUpControl(parent, new __GdViewer_MouseUpControlEvent(Button, Shift, x, y));
-        }
-        public virtual void MouseDownControl(int Button, int Shift, int x, int y)
-        {
-            parent.RaiseOnMouseDownControl(parent, new __GdViewer_MouseDownControlEvent(Button, Shift, x, y));
-        }
-        public virtual void DblClickControl()
-        {
-            parent.RaiseOnDblClickControl(parent, new System.EventArgs());
-        }
-        public virtual void ClickControl()
-        {
-            parent.RaiseOnClickControl(parent, new System.EventArgs());
-        }
-        public virtual void MouseMoveControl(int Button, int Shift, int x, int y)
-        {
-            parent.RaiseOnMouseMoveControl(parent, new __GdViewer_MouseMoveControlEvent(Button, Shift, x, y));
-        }
-        /// <summary>
-        /// KeyCode arrives by ref, but the event object stores a copy, so handlers cannot change
-        /// the key that goes back to the COM control.
-        /// </summary>
-        public virtual void KeyDownControl(ref short KeyCode, int Shift)
-        {
-            parent.RaiseOnKeyDownControl(parent, new __GdViewer_KeyDownControlEvent(ref KeyCode, Shift));
-        }
-        public virtual void KeyUpControl(ref short KeyCode, int Shift)
-        {
-            parent.RaiseOnKeyUpControl(parent, new __GdViewer_KeyUpControlEvent(ref KeyCode, Shift));
-        }
-        /// <summary>
-        /// As with KeyDown, a handler cannot change the value passed back through ref.
-        /// </summary>
-        public virtual void KeyPressControl(ref short KeyAscii)
-        {
-            parent.RaiseOnKeyPressControl(parent, new __GdViewer_KeyPressControlEvent(ref KeyAscii));
-        }
-        public virtual void Display()
-        {
-            parent.RaiseOnDisplay(parent, new System.EventArgs());
-        }
-        public virtual void PictureChanged()
-        {
-            parent.RaiseOnPictureChanged(parent, new System.EventArgs());
-        }
-        public virtual void PictureChange()
-        {
-            parent.RaiseOnPictureChange(parent, new System.EventArgs());
-        }
-        /// <summary>
-        /// Handles and Count are passed through as the raw ints from the COM event.
-        /// </summary>
-        public virtual void FilesDrop(int Handles, int Count)
-        {
-            parent.RaiseOnFilesDrop(parent, new __GdViewer_FilesDropEvent(Handles, Count));
-        }
-        public virtual void FileDrop(int FileName, int Count)
-        {
-            parent.RaiseOnFileDrop(parent, new __GdViewer_FileDropEvent(FileName, Count));
-        }
-        public virtual void PageChange()
-        {
-            parent.RaiseOnPageChange(parent, new System.EventArgs());
-        }
-        public virtual void Rotation(short Degree, short Direction)
-        {
-            parent.RaiseOnRotation(parent, new __GdViewer_RotationEvent(Degree, Direction));
-        }
-        public virtual void ScrollControl()
-        {
-            parent.RaiseOnScrollControl(parent, new System.EventArgs());
-        }
-        public virtual void ZoomChange()
-        {
-            parent.RaiseOnZoomChange(parent, new System.EventArgs());
-        }
-        /// <summary>
-        /// The payload is a variant that is passed on as it is, and uid is the Guid that came with
-        /// it.
-        /// </summary>
-        public virtual void DataReceived(ref object arBytes, System.Guid uid)
-        {
-            parent.RaiseOnDataReceived(parent, new __GdViewer_DataReceivedEvent(ref arBytes, uid));
-        }
-    }
 }

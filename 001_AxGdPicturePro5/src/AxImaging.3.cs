@@ -7,7 +7,7 @@ namespace AxGdPicturePro5 {
     using stdole;
     
     
-    public partial class AxImaging : System.Windows.Forms.AxHost {
+    public partial class AxImaging : AxHost {
         
         /// <summary>
         /// arTagData is passed by ref so the control can replace the array with the tag's raw
@@ -472,7 +472,7 @@ namespace AxGdPicturePro5 {
             // AxHost.GetPictureFromIPicture converts the COM picture returned by the control into
             // a managed Image. The cast relies on that helper returning an Image, or null when the
             // control returns no picture.
-            return ((System.Drawing.Image)(System.Windows.Forms.AxHost.GetPictureFromIPicture(this.ocx.GetPictureFromGdPictureImage(nImageID))));
+            return ((System.Drawing.Image)(GetPictureFromIPicture(this.ocx.GetPictureFromGdPictureImage(nImageID))));
         }
         
         public virtual  System.Drawing.Image GetPicture() {
@@ -481,7 +481,7 @@ namespace AxGdPicturePro5 {
             }
             // Same conversion as GetPictureFromGdPictureImage, but for the control's current image
             // rather than one chosen by ID.
-            return ((System.Drawing.Image)(System.Windows.Forms.AxHost.GetPictureFromIPicture(this.ocx.GetPicture())));
+            return ((System.Drawing.Image)(GetPictureFromIPicture(this.ocx.GetPicture())));
         }
         
         public virtual GdPicturePro5.GdPictureStatus CloseNativeImage() {

@@ -6,7 +6,7 @@ namespace AxGdPicturePro5
     using System.Windows.Forms;
 
 
-    public partial class AxImaging : System.Windows.Forms.AxHost
+    public partial class AxImaging : AxHost
     {
 
         /// <summary>

@@ -1,6 +1,6 @@
 namespace AxGdPicturePro5
 {
-    public partial class AxImaging : global::System.Windows.Forms.AxHost
+    public partial class AxImaging : AxHost
     {
         /// <summary>
         /// Every member of this class first checks ocx, which is null until the hosted component

@@ -1,5 +1,5 @@
 namespace AxGdPicturePro5 {
-    public partial class AxImaging : System.Windows.Forms.AxHost {
+    public partial class AxImaging : AxHost {
 
         public virtual GdPicturePro5.GdPictureStatus DrawFillRectangle(int nDstLeft, int nDstTop, int nWidth, int nHeight) {
             // Every wrapper begins with this guard. The ocx field is null until the hosted control

@@ -5,7 +5,7 @@ namespace AxGdPicturePro5
     /// <summary>
     /// Support class for the Imaging ActiveX control.
     /// </summary>
-    public partial class AxImaging : System.Windows.Forms.AxHost
+    public partial class AxImaging : AxHost
     {
         /// <summary>
         /// Every wrapper below follows one rule: if the control's interface is not attached yet, it
@@ -611,7 +611,7 @@ namespace AxGdPicturePro5
                 this.eventMulticaster = new AxImagingEventMulticaster(this);
                 // Any exception while connecting is caught, so a failed connection leaves no
                 // cookie and raises nothing.
-                this.cookie = new System.Windows.Forms.AxHost.ConnectionPointCookie(this.ocx, this.eventMulticaster, typeof(GdPicturePro5.__Imaging));
+                this.cookie = new AxHost.ConnectionPointCookie(this.ocx, this.eventMulticaster, typeof(GdPicturePro5.__Imaging));
             }
             catch (System.Exception)
             {

@@ -5,7 +5,7 @@ namespace AxGdPicturePro5
     using System.Drawing;
     
     
-    public partial class AxImaging : System.Windows.Forms.AxHost
+    public partial class AxImaging : AxHost
     {
 
         /// <summary>

@@ -121,140 +121,140 @@ namespace GdPicturePro5
     /// Its parameter list must match the __GdViewerCnt member of the same name exactly, because
     /// handlers are forwarded to that member's arguments.
     /// </summary>
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewerCnt_ClickControlEventHandler();
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewerCnt_DataReceivedEventHandler([In] int nPercentProgress, [In] int nLeftToTransfer, [In] int nTotalLength);
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewerCnt_DblClickControlEventHandler();
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewerCnt_DisplayEventHandler();
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewerCnt_FileDropEventHandler([MarshalAs(UnmanagedType.BStr), In] string sFilePath);
 
     /// <summary>
     /// The by-ref Array is mirrored from the interface. A handler must also take it by ref, or the
     /// delegate no longer matches the FilesDrop member.
     /// </summary>
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewerCnt_FilesDropEventHandler([In, Out] ref Array sFilesPath, [In] int nFilesCount);
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewerCnt_KeyDownControlEventHandler([In, Out] ref short KeyAscii, [In, Out] ref short shift);
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewerCnt_KeyPressControlEventHandler([In, Out] ref short KeyAscii);
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewerCnt_KeyUpControlEventHandler([In, Out] ref short KeyAscii, [In, Out] ref short shift);
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewerCnt_MouseDownControlEventHandler([In, Out] ref short Button, [In, Out] ref short shift, [In, Out] ref float X, [In, Out] ref float y);
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewerCnt_MouseMoveControlEventHandler([In, Out] ref short Button, [In, Out] ref short shift, [In, Out] ref float X, [In, Out] ref float y);
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewerCnt_MouseUpControlEventHandler([In, Out] ref short Button, [In, Out] ref short shift, [In, Out] ref float X, [In, Out] ref float y);
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewerCnt_PageChangeEventHandler();
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewerCnt_PaintControlEventHandler();
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewerCnt_PictureChangeEventHandler();
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewerCnt_PictureChangedEventHandler();
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewerCnt_ResizeControlEventHandler();
 
     /// <summary>
     /// RotateFlipType is the value passed through from the Rotation event. The handler receives it
     /// unchanged as an input.
     /// </summary>
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewerCnt_RotationEventHandler([In] RotateFlipType nRotation);
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewerCnt_ScrollControlEventHandler();
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewerCnt_ZoomChangeEventHandler();
 
     /// <summary>
     /// These are the __GdViewer-side counterparts of the __GdViewerCnt handlers above. Each one
     /// must keep the same signature as the __GdViewer interface member it is named after.
     /// </summary>
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewer_ClickControlEventHandler();
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewer_DataReceivedEventHandler([In] int nPercentProgress, [In] int nLeftToTransfer, [In] int nTotalLength);
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewer_DblClickControlEventHandler();
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewer_DisplayEventHandler();
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewer_FileDropEventHandler([MarshalAs(UnmanagedType.BStr), In] string sFilePath);
 
     /// <summary>
     /// ref Array with a separate count has the same rules as the interface member: changes flow
     /// back, and the array's length is the bound to rely on.
     /// </summary>
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewer_FilesDropEventHandler([In, Out] ref Array sFilesPath, [In] int nFilesCount);
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewer_KeyDownControlEventHandler([In, Out] ref short KeyAscii, [In, Out] ref short shift);
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewer_KeyPressControlEventHandler([In, Out] ref short KeyAscii);
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewer_KeyUpControlEventHandler([In, Out] ref short KeyAscii, [In, Out] ref short shift);
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewer_MouseDownControlEventHandler([In, Out] ref short Button, [In, Out] ref short shift, [In, Out] ref float X, [In, Out] ref float y);
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewer_MouseMoveControlEventHandler([In, Out] ref short Button, [In, Out] ref short shift, [In, Out] ref float X, [In, Out] ref float y);
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewer_MouseUpControlEventHandler([In, Out] ref short Button, [In, Out] ref short shift, [In, Out] ref float X, [In, Out] ref float y);
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewer_PageChangeEventHandler();
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewer_PaintControlEventHandler();
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewer_PictureChangeEventHandler();
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewer_PictureChangedEventHandler();
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewer_ResizeControlEventHandler();
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewer_RotationEventHandler([In] RotateFlipType nRotation);
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewer_ScrollControlEventHandler();
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void __GdViewer_ZoomChangeEventHandler();
 
 }

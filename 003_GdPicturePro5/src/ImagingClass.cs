@@ -12,6 +12,9 @@ namespace GdPicturePro5
     [ComImport, Guid("98DD86C5-41AB-4F46-97DA-F758AD460584"), ComSourceInterfaces("GdPicturePro5.__Imaging\0\0"), TypeLibType(TypeLibTypeFlags.FControl), ClassInterface(ClassInterfaceType.None)]
     public class ImagingClass : _Imaging, Imaging, __Imaging_Event
     {
+        [MethodImpl(MethodImplOptions.InternalCall), SpecialName]
+        public virtual extern void _VtblGap7_482();
+
         /// <summary>
         /// Each DispId must stay equal to the dispatch ID in the type library. Reordering members
         /// in this file is harmless, but changing an ID points the call at a different native
