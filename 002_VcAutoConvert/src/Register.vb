@@ -56,7 +56,7 @@ Public Class Register
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "Register"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Registrieren"
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -49,7 +49,7 @@ Public Class frm_About
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "frm_About"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Info"
         Me.ResumeLayout(False)
     End Sub

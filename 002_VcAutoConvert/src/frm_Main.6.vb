@@ -39,7 +39,7 @@ Partial Public Class frm_Main
         RegistrySubKey = LocalMachine.OpenSubKey("software\\TALSAREN\\VcAutoConvert\\Monitor")
         txt_Monitor.Text = CType(RegistrySubKey.GetValue("MonitorPath", System.Environment.GetFolderPath(System.Environment.SpecialFolder.Personal)), String)
         chk_Subdir.Checked = CType(RegistrySubKey.GetValue("CheckSubDirs", True), Boolean)
-        txt_Extension.Text = CType(RegistrySubKey.GetValue("Extension", "*.plt"), String)
+        txt_Extension.Text = CType(RegistrySubKey.GetValue("Extension", "plt"), String)
         chk_AutoStart.Checked = CType(RegistrySubKey.GetValue("AutoStart", False), Boolean)
         Logging = CType(RegistrySubKey.GetValue("Logging", False), Boolean)
         chk_Logging.Checked = Logging
@@ -57,6 +57,7 @@ Partial Public Class frm_Main
         chk_KillSource.Checked = CType(RegistrySubKey.GetValue("KillSource", False), Boolean)
         cmb_PaperSize.SelectedIndex = CType(RegistrySubKey.GetValue("PaperIndex", 1), Integer)
         chk_OrigSize.Checked = CType(RegistrySubKey.GetValue("UseOriginalSize", True), Boolean)
+        txt_UserWidth.Text = CType(RegistrySubKey.GetValue("UserWidth", String.Empty), String)
         ' Only 1, 4, 8 and 24 select a radio button; any other stored value leaves them unchanged.
         ColorDepth = CType(RegistrySubKey.GetValue("ColorDepth", 24), Byte)
         Select Case ColorDepth
@@ -144,7 +145,7 @@ Partial Public Class frm_Main
         If chk_AutoStart.Checked = True Then
             FileSystemWatcher1.EnableRaisingEvents = True
         End If
-
+        isInitialized = True
     End Sub
 
     ''' <summary>
@@ -263,7 +264,7 @@ Partial Public Class frm_Main
             ' Only Changed events start a conversion, so a file is picked up when it is written
             ' to.
             If e.ChangeType = System.IO.WatcherChangeTypes.Changed Then
-                Convert(e.FullPath, txt_Monitor.Text, chk_KillSource.Checked)
+                Convert(e.FullPath, txt_DefaultOutputDir.Text, chk_KillSource.Checked)
             End If
         End If
     End Sub
@@ -308,10 +309,10 @@ Partial Public Class frm_Main
                 If Logging Then
                     EventLog1.WriteEntry("Dateiereignis festgestellt: " & path, EventLogEntryType.Information)
                 End If
-                ' Keeps the last backslash, so for path "C:\in\a.plt" FileName is "\a.plt" and
+                ' Keeps the last path separator, so on Windows for path "C:\in\a.plt" FileName is "\a.plt" and
                 ' OutputFile becomes OutputDir & "\a.", ready for an extension. Only a
                 ' three-letter source extension is cut off cleanly.
-                FileName = path.Remove(0, path.LastIndexOf("\"))
+                FileName = path.Remove(0, path.LastIndexOf(System.IO.Path.DirectorySeparatorChar))
                 OutputFile = OutputDir & FileName.Remove(FileName.Length - 3, 3)
                 ' Drops the trailing dot and adds "tmp.tif", so for OutputDir "C:\out" the
                 ' converter writes "C:\out\atmp.tif". This file is deleted after the result is
@@ -495,7 +496,7 @@ Partial Public Class frm_Main
             If Logging Then
                 EventLog1.WriteEntry("Dateiereignis festgestellt: " & path, EventLogEntryType.Information)
             End If
-            SourceName = path.Remove(0, path.LastIndexOf("\"))
+            SourceName = path.Remove(0, path.LastIndexOf(System.IO.Path.DirectorySeparatorChar))
             ' Uses the same base name as the imaging path, but the converter writes the final file
             ' itself, so no temporary file is made.
             OutputFile = OutputDir & SourceName.Remove(SourceName.Length - 3, 3) & FileType.ExtByIndex(cmb_TargetFormat.SelectedIndex)
@@ -610,6 +611,7 @@ Partial Public Class frm_Main
         Dim RegistrySubKey As Microsoft.Win32.RegistryKey
         RegistrySubKey = LocalMachine.OpenSubKey("software\\TALSAREN\\VcAutoConvert\\Watermark", True)
         RegistrySubKey.SetValue("Watermark", chk_Watermark.Checked)
+        RegistrySubKey.Close()
         insertWatermark = chk_Watermark.Checked
     End Sub
 
@@ -617,6 +619,7 @@ Partial Public Class frm_Main
         Dim RegistrySubKey As Microsoft.Win32.RegistryKey
         RegistrySubKey = LocalMachine.OpenSubKey("software\\TALSAREN\\VcAutoConvert\\Monitor", True)
         RegistrySubKey.SetValue("AutoStart", chk_AutoStart.Checked)
+        RegistrySubKey.Close()
         cmd_Start.Enabled = Not chk_AutoStart.Checked
         cmd_Stop.Enabled = chk_AutoStart.Checked
     End Sub
@@ -625,6 +628,7 @@ Partial Public Class frm_Main
         Dim RegistrySubKey As Microsoft.Win32.RegistryKey
         RegistrySubKey = LocalMachine.OpenSubKey("software\\TALSAREN\\VcAutoConvert\\Convert", True)
         RegistrySubKey.SetValue("KillSource", chk_KillSource.Checked)
+        RegistrySubKey.Close()
     End Sub
 
     Private Sub MenuItem5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles MenuItem5.Click

@@ -399,9 +399,9 @@ Partial Public Class frm_Main
         If dlg_OpenBatchFile.ShowDialog() = DialogResult.OK Then
             lst_Batch.Items.AddRange(CType(dlg_OpenBatchFile.FileNames, Object()))
             tmpstr = (CType(lst_Batch.Items(0), String))
-            ' This keeps the folder part including the trailing backslash, e.g. "C:\Plans\a.dwg"
+            ' This keeps the folder part including the trailing path separator, e.g. "C:\Plans\a.dwg"
             ' gives "C:\Plans\". It is taken from the first list entry.
-            tmpstr = tmpstr.Substring(0, tmpstr.LastIndexOf("\") + 1)
+            tmpstr = tmpstr.Substring(0, tmpstr.LastIndexOf(System.IO.Path.DirectorySeparatorChar) + 1)
             Lastdir.SetValue("LastDir", tmpstr)
         End If
         Lastdir.Close()

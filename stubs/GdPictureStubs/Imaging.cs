@@ -114,18 +114,18 @@ namespace GdPictureStubs
 
         public GdPictureStatus SetHorizontalResolution(float nHorizontalresolution)
         {
-            Current.SetResolution(nHorizontalresolution, Current.VerticalResolution);
+            Current.SetResolution(nHorizontalresolution, Dpi(Current.VerticalResolution));
             return GdPictureStatus.OK;
         }
 
         public GdPictureStatus SetVerticalResolution(float nVerticalresolution)
         {
-            Current.SetResolution(Current.HorizontalResolution, nVerticalresolution);
+            Current.SetResolution(Dpi(Current.HorizontalResolution), nVerticalresolution);
             return GdPictureStatus.OK;
         }
 
         /// <summary>
-        /// Writes the text from (nDstLeft, nDstTop), turned counter-clockwise by nAngle degrees, in
+        /// Writes the text from (nDstLeft, nDstTop), turned clockwise by nAngle degrees, in
         /// a font nFontSize pixels high.
         /// </summary>
         public GdPictureStatus DrawRotatedText(float nAngle, string sText, int nDstLeft, int nDstTop, int nFontSize, GdPicturePro5.FontStyle nFontStyle, Colors nColorARGB, string sFontName, bool bAntiAlias)
@@ -137,7 +137,7 @@ namespace GdPictureStubs
             {
                 g.TextRenderingHint = bAntiAlias ? System.Drawing.Text.TextRenderingHint.AntiAlias : System.Drawing.Text.TextRenderingHint.SingleBitPerPixelGridFit;
                 g.TranslateTransform(nDstLeft, nDstTop);
-                g.RotateTransform(-nAngle);
+                g.RotateTransform(nAngle);
                 g.DrawString(sText, font, brush, 0, 0);
             }
             return GdPictureStatus.OK;
@@ -247,9 +247,13 @@ namespace GdPictureStubs
                 document.Info.Creator = sCreator;
                 document.Info.Author = sAuthor;
                 PdfPage page = document.AddPage();
-                page.Width = XUnit.FromInch(image.Width / image.HorizontalResolution);
-                page.Height = XUnit.FromInch(image.Height / image.VerticalResolution);
-                image.Save(png, ImageFormat.Png);
+                page.Width = XUnit.FromInch(image.Width / Dpi(image.HorizontalResolution));
+                page.Height = XUnit.FromInch(image.Height / Dpi(image.VerticalResolution));
+                // The PDF writer reads no indexed PNG, so the page goes in as 32-bit ARGB.
+                using (Bitmap argb = ToArgb(image))
+                {
+                    argb.Save(png, ImageFormat.Png);
+                }
                 png.Position = 0;
                 using (XGraphics graphics = XGraphics.FromPdfPage(page))
                 using (XImage picture = XImage.FromStream(png))
@@ -423,10 +427,18 @@ namespace GdPictureStubs
             return palette;
         }
 
+        /// <summary>
+        /// An image that names no resolution has 0 dpi here; it counts as 96.
+        /// </summary>
+        internal static float Dpi(float resolution)
+        {
+            return resolution > 0 ? resolution : 96;
+        }
+
         private static Bitmap NewLike(Image image, int width, int height, PixelFormat format)
         {
             Bitmap bitmap = new Bitmap(width, height, format);
-            bitmap.SetResolution(image.HorizontalResolution, image.VerticalResolution);
+            bitmap.SetResolution(Dpi(image.HorizontalResolution), Dpi(image.VerticalResolution));
             return bitmap;
         }
 

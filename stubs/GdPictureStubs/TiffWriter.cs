@@ -63,9 +63,9 @@ namespace GdPictureStubs
                 writer.Write((short)8);
                 writer.Write((short)8);
             }
-            writer.Write((int)Math.Round(image.HorizontalResolution * 100));
+            writer.Write((int)Math.Round(Imaging.Dpi(image.HorizontalResolution) * 100));
             writer.Write(100);
-            writer.Write((int)Math.Round(image.VerticalResolution * 100));
+            writer.Write((int)Math.Round(Imaging.Dpi(image.VerticalResolution) * 100));
             writer.Write(100);
             if (indexed)
             {

@@ -23,4 +23,14 @@ Public Class VcFileTypeTests
         Assert.Equal("WMF", FileType.FormatByIndex(17))
     End Sub
 
+    <Fact>
+    Public Sub UnknownNamesHaveNoIndex()
+        Dim FileType As New VcFileType()
+        Assert.Equal(-1, FileType.Index("TIFF"))
+        Assert.Equal(-1, FileType.Index(Nothing))
+        Assert.Equal(-1, FileType.Index("tagged image file format (*.tif)"))
+        Assert.Throws(Of IndexOutOfRangeException)(Function() FileType.FormatByName("TIFF"))
+        Assert.Throws(Of IndexOutOfRangeException)(Function() FileType.ExtByName("TIFF"))
+    End Sub
+
 End Class
