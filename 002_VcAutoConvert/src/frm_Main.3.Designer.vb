@@ -21,7 +21,6 @@ Partial Class frm_Main
         '
         'FileSystemWatcher1
         '
-        Me.FileSystemWatcher1.EnableRaisingEvents = False
         Me.FileSystemWatcher1.Filter = "*.plt"
         Me.FileSystemWatcher1.IncludeSubdirectories = True
         Me.FileSystemWatcher1.NotifyFilter = System.IO.NotifyFilters.LastWrite

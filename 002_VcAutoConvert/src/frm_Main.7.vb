@@ -385,6 +385,7 @@ Partial Public Class frm_Main
             Convert.SetValue("UserHeight", txt_UserHeight.Text)
             Convert.SetValue("UserWidth", txt_UserWidth.Text)
         End If
+        Convert.Close()
     End Sub
 
     Private Sub cmd_AddBatch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmd_AddBatch.Click

@@ -99,10 +99,10 @@ Public Module Program
     End Sub
 
     ''' <summary>
-    ''' Handles window events until the condition holds or 30 seconds have passed.
+    ''' Handles window events until the condition holds or the seconds have passed.
     ''' </summary>
-    Public Function WaitFor(ByVal Condition As Func(Of Boolean)) As Boolean
-        Dim Until As DateTime = DateTime.Now.AddSeconds(30)
+    Public Function WaitFor(ByVal Condition As Func(Of Boolean), Optional ByVal Seconds As Integer = 30) As Boolean
+        Dim Until As DateTime = DateTime.Now.AddSeconds(Seconds)
         Do Until Condition() OrElse DateTime.Now > Until
             Application.DoEvents()
             Thread.Sleep(20)

@@ -17,7 +17,7 @@ Public Class SettingsTests
             Assert.Equal(Environment.GetFolderPath(Environment.SpecialFolder.Personal), Form.txt_Monitor.Text)
             Assert.Equal("plt", Form.txt_Extension.Text)
             Assert.True(Form.chk_Subdir.Checked)
-            Assert.False(Form.chk_AutoStart.Checked)
+            Assert.False(Form.chk_AutoStart.Checked Or Form.FileSystemWatcher1.EnableRaisingEvents)
             Assert.True(Form.cmd_Start.Enabled)
             Assert.False(Form.cmd_Stop.Enabled)
             Assert.Equal(0, Form.cmb_TargetFormat.SelectedIndex)
