@@ -309,7 +309,7 @@ Partial Public Class frm_Main
                 If Logging Then
                     EventLog1.WriteEntry("Dateiereignis festgestellt: " & path, EventLogEntryType.Information)
                 End If
-                ' Keeps the last path separator, so on Windows for path "C:\in\a.plt" FileName is "\a.plt" and
+                ' Keeps the last path separator, so for path "C:\in\a.plt" FileName is "\a.plt" and
                 ' OutputFile becomes OutputDir & "\a.", ready for an extension. Only a
                 ' three-letter source extension is cut off cleanly.
                 FileName = path.Remove(0, path.LastIndexOf(System.IO.Path.DirectorySeparatorChar))

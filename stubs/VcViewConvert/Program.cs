@@ -33,11 +33,13 @@ internal static class Program
         try
         {
             // Managed streams, so MONO_IOMAP reaches paths with backslashes.
+            // The page is copied to 32-bit ARGB first: System.Drawing here writes no indexed TIFF.
             using (FileStream source = File.OpenRead(args[2]))
             using (Image image = Image.FromStream(source))
+            using (Bitmap page = new Bitmap(image))
             using (FileStream target = File.Create(args[3]))
             {
-                image.Save(target, format);
+                page.Save(target, format);
             }
             return 0;
         }
