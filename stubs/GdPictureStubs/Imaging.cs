@@ -188,24 +188,26 @@ namespace GdPictureStubs
             {
                 palette[i] = Color.FromArgb(i, i, i);
             }
-            return ToIndexed(PixelFormat.Format8bppIndexed, palette, rgb => (byte)Brightness(rgb));
+            return ToIndexed(PixelFormat.Format8bppIndexed, palette, ArgbPixels(Current), rgb => (byte)Brightness(rgb));
         }
 
         public GdPictureStatus ConvertTo1Bpp()
         {
-            return ToIndexed(PixelFormat.Format1bppIndexed, new Color[] { Color.Black, Color.White }, rgb => (byte)(Brightness(rgb) < 128 ? 0 : 1));
+            return ToIndexed(PixelFormat.Format1bppIndexed, new Color[] { Color.Black, Color.White }, ArgbPixels(Current), rgb => (byte)(Brightness(rgb) < 128 ? 0 : 1));
         }
 
         public GdPictureStatus ConvertTo4BppQ()
         {
-            Color[] palette = Quantize(GetPixels(ToArgb(Current)), 16);
-            return ToIndexed(PixelFormat.Format4bppIndexed, palette, rgb => Nearest(palette, rgb));
+            int[] pixels = ArgbPixels(Current);
+            Color[] palette = Quantize(pixels, 16);
+            return ToIndexed(PixelFormat.Format4bppIndexed, palette, pixels, rgb => Nearest(palette, rgb));
         }
 
         public GdPictureStatus ConvertTo8BppQ()
         {
-            Color[] palette = Quantize(GetPixels(ToArgb(Current)), 256);
-            return ToIndexed(PixelFormat.Format8bppIndexed, palette, rgb => Nearest(palette, rgb));
+            int[] pixels = ArgbPixels(Current);
+            Color[] palette = Quantize(pixels, 256);
+            return ToIndexed(PixelFormat.Format8bppIndexed, palette, pixels, rgb => Nearest(palette, rgb));
         }
 
         public GdPictureStatus ConvertTo24BppRGB()
@@ -342,12 +344,11 @@ namespace GdPictureStubs
 
         /// <summary>
         /// Makes the current image an indexed one of the given format and palette, each pixel's
-        /// index chosen from its colour.
+        /// index chosen from its colour in the current image's ARGB pixels.
         /// </summary>
-        private GdPictureStatus ToIndexed(PixelFormat format, Color[] palette, Func<int, byte> indexOf)
+        private GdPictureStatus ToIndexed(PixelFormat format, Color[] palette, int[] pixels, Func<int, byte> indexOf)
         {
             Bitmap image = Current;
-            int[] pixels = GetPixels(ToArgb(image));
             Dictionary<int, byte> indexes = new Dictionary<int, byte>();
             Bitmap indexed = NewLike(image, image.Width, image.Height, format);
             ColorPalette entries = indexed.Palette;
@@ -457,6 +458,14 @@ namespace GdPictureStubs
                 g.DrawImage(image, new Rectangle(0, 0, width, height));
             }
             return copy;
+        }
+
+        private static int[] ArgbPixels(Image image)
+        {
+            using (Bitmap copy = ToArgb(image))
+            {
+                return GetPixels(copy);
+            }
         }
 
         private static int[] GetPixels(Bitmap image)

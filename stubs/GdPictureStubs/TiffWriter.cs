@@ -24,7 +24,6 @@ namespace GdPictureStubs
             byte[] strip = lzw ? Compress(pixels) : pixels;
 
             BinaryWriter writer = new BinaryWriter(stream);
-            List<int[]> tags = new List<int[]>();
             int tagCount = indexed ? 13 : 12;
             int extra = 8 + 2 + tagCount * 12 + 4;
             // Values too long for an entry follow the directory: bits per sample, resolutions,

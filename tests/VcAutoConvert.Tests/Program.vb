@@ -45,12 +45,6 @@ Public Module Program
         Key.Close()
     End Function
 
-    Public Sub SetSetting(ByVal SubKey As String, ByVal Name As String, ByVal Value As Object)
-        Dim Key As RegistryKey = Registry.LocalMachine.OpenSubKey(("software\TALSAREN\VcAutoConvert\" & SubKey).TrimEnd("\"c), True)
-        Key.SetValue(Name, Value)
-        Key.Close()
-    End Sub
-
     Public Function GetExport(ByVal Name As String) As Object
         Dim Key As RegistryKey = Registry.CurrentUser.OpenSubKey("software\TALSAREN\VcView Convert\Export")
         GetExport = Key.GetValue(Name)
