@@ -122,9 +122,9 @@ Partial Public Class frm_Main
         Me.Controls.Remove(gdPicture)
         gdPicture.Dispose()
 
-        num_Red.Value = CType(Red, Integer)
-        num_Green.Value = CType(Green, Integer)
-        num_Blue.Value = CType(Blue, Integer)
+        num_Red.Value = Red
+        num_Green.Value = Green
+        num_Blue.Value = Blue
 
         Color.FromArgb(CType(Alpha, Integer), CType(Red, Integer), CType(Green, Integer), CType(Blue, Integer))
         '######################
@@ -178,7 +178,7 @@ Partial Public Class frm_Main
         FolderBrowserDialog1.ShowDialog()
         Dim RegistrySubKey As Microsoft.Win32.RegistryKey
         RegistrySubKey = LocalMachine.OpenSubKey("software\\TALSAREN\\VcAutoConvert\\Monitor", True)
-        RegistrySubKey.SetValue("MonitorPath", CType(FolderBrowserDialog1.SelectedPath, String))
+        RegistrySubKey.SetValue("MonitorPath", FolderBrowserDialog1.SelectedPath)
         RegistrySubKey.Close()
         txt_Monitor.Text = FolderBrowserDialog1.SelectedPath
     End Sub
@@ -348,7 +348,7 @@ Partial Public Class frm_Main
                     MsgBox("Konvertiertes TIFF geladen.", MsgBoxStyle.OKOnly, "Stufe 1")
                 End If
                 If insertWatermark Then
-                    TransparentColor = gdPic.argb(CInt(Alpha), CInt(Red), CInt(Green), CInt(Blue))
+                    TransparentColor = gdPic.argb(Alpha, Red, Green, Blue)
                     LogoID = gdPic.CreateImageFromFile(CStr(RegistrySubKey.GetValue("Logo")))
                     If Debug Then
                         AxGdViewer1.DisplayFromGdPictureImage(gdPic.GetNativeImage())
@@ -536,7 +536,7 @@ Partial Public Class frm_Main
     Private Sub cmb_TargetFormat_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmb_TargetFormat.SelectedValueChanged
         Dim RegistrySubKey As Microsoft.Win32.RegistryKey
         RegistrySubKey = LocalMachine.OpenSubKey("software\\TALSAREN\\VcAutoConvert\\Convert", True)
-        RegistrySubKey.SetValue("TargetFormat", CType(cmb_TargetFormat.SelectedIndex, Integer))
+        RegistrySubKey.SetValue("TargetFormat", cmb_TargetFormat.SelectedIndex)
         RegistrySubKey.Close()
 
     End Sub

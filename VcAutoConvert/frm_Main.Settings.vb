@@ -23,7 +23,7 @@ Partial Public Class frm_Main
         ' is set up from the stored OcxState and added to the form before argb is called, then
         ' removed and disposed at the end of the handler.
         gdPic = New AxGdPicturePro5.AxImaging
-        CType(gdPic, System.ComponentModel.ISupportInitialize).BeginInit()
+        gdPic.BeginInit()
 
         gdPic.Enabled = True
         gdPic.Location = New System.Drawing.Point(328, 520)
@@ -33,7 +33,7 @@ Partial Public Class frm_Main
         gdPic.TabIndex = 3
         Me.Controls.Add(gdPic)
 
-        CType(gdPic, System.ComponentModel.ISupportInitialize).EndInit()
+        gdPic.EndInit()
 
 
         Transparent = Registry.LocalMachine.OpenSubKey("software\\TALSAREN\VcAutoConvert\\Watermark", True)
@@ -56,7 +56,7 @@ Partial Public Class frm_Main
          New System.Resources.ResourceManager(GetType(frm_Main))
 
         gdPic = New AxGdPicturePro5.AxImaging
-        CType(gdPic, System.ComponentModel.ISupportInitialize).BeginInit()
+        gdPic.BeginInit()
 
         gdPic.Enabled = True
         gdPic.Location = New System.Drawing.Point(328, 520)
@@ -66,7 +66,7 @@ Partial Public Class frm_Main
         gdPic.TabIndex = 3
         Me.Controls.Add(gdPic)
 
-        CType(gdPic, System.ComponentModel.ISupportInitialize).EndInit()
+        gdPic.EndInit()
 
 
         Transparent = Registry.LocalMachine.OpenSubKey("software\\TALSAREN\VcAutoConvert\\Watermark", True)
@@ -88,7 +88,7 @@ Partial Public Class frm_Main
          New System.Resources.ResourceManager(GetType(frm_Main))
 
         gdPic = New AxGdPicturePro5.AxImaging
-        CType(gdPic, System.ComponentModel.ISupportInitialize).BeginInit()
+        gdPic.BeginInit()
 
         gdPic.Enabled = True
         gdPic.Location = New System.Drawing.Point(328, 520)
@@ -98,7 +98,7 @@ Partial Public Class frm_Main
         gdPic.TabIndex = 3
         Me.Controls.Add(gdPic)
 
-        CType(gdPic, System.ComponentModel.ISupportInitialize).EndInit()
+        gdPic.EndInit()
 
 
         Transparent = Registry.LocalMachine.OpenSubKey("software\\TALSAREN\VcAutoConvert\\Watermark", True)
@@ -122,7 +122,7 @@ Partial Public Class frm_Main
                 New System.Resources.ResourceManager(GetType(frm_Main))
 
             gdPic = New AxGdPicturePro5.AxImaging
-            CType(gdPic, System.ComponentModel.ISupportInitialize).BeginInit()
+            gdPic.BeginInit()
             gdPic.Enabled = True
             gdPic.Location = New System.Drawing.Point(328, 520)
             gdPic.Name = "gdPic"
@@ -130,7 +130,7 @@ Partial Public Class frm_Main
             gdPic.Size = New System.Drawing.Size(28, 28)
             gdPic.TabIndex = 3
             Me.Controls.Add(gdPic)
-            CType(gdPic, System.ComponentModel.ISupportInitialize).EndInit()
+            gdPic.EndInit()
             ' ColorGetARGBFromARGBValue splits the chosen colour into the Alpha, Red, Green and
             ' Blue fields. The spinner assignments below fire the ValueChanged handlers whenever a
             ' value differs, and each handler writes the registry again. The write after them
@@ -398,7 +398,7 @@ Partial Public Class frm_Main
          Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments)), String)
 
         If dlg_OpenBatchFile.ShowDialog() = DialogResult.OK Then
-            lst_Batch.Items.AddRange(CType(dlg_OpenBatchFile.FileNames, Object()))
+            lst_Batch.Items.AddRange(dlg_OpenBatchFile.FileNames)
             tmpstr = (CType(lst_Batch.Items(0), String))
             ' This keeps the folder part including the trailing path separator, e.g. "C:\Plans\a.dwg"
             ' gives "C:\Plans\". It is taken from the first list entry.
@@ -528,7 +528,7 @@ Partial Public Class frm_Main
         ' saved. The default folder goes to the Convert key.
         If System.IO.Directory.Exists(txt_DefaultOutputDir.Text) = True Then
             Convert = Registry.LocalMachine.OpenSubKey("software\\TALSAREN\\VcAutoConvert\\Convert", True)
-            Convert.SetValue("OutputDirectory", CStr(txt_DefaultOutputDir.Text))
+            Convert.SetValue("OutputDirectory", txt_DefaultOutputDir.Text)
             Convert.Close()
         End If
     End Sub
@@ -539,7 +539,7 @@ Partial Public Class frm_Main
         ' The same rule applies to the batch output folder, which is stored under the Batch key.
         If System.IO.Directory.Exists(txt_OutputDir.Text) Then
             Convert = Registry.LocalMachine.OpenSubKey("software\\TALSAREN\\VcAutoConvert\\Batch", True)
-            Convert.SetValue("OutputDirectory", CStr(txt_OutputDir.Text))
+            Convert.SetValue("OutputDirectory", txt_OutputDir.Text)
             Convert.Close()
         End If
     End Sub

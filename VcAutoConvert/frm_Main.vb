@@ -116,7 +116,7 @@ Partial Public Class frm_Main
 
     Public Sub New()
         Dim type As Integer, Papertype As Integer
-        Dim FileType As VcFileType, key As Microsoft.Win32.RegistryKey
+        Dim key As Microsoft.Win32.RegistryKey
         ' The key must already exist under HKLM and be opened writable for the write-back below.
         ' OpenSubKey returns Nothing when the key is missing, so the next call needs it present.
         key = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("software\\TALSAREN\\VcAutoConvert\\Convert", True)
@@ -131,10 +131,9 @@ Partial Public Class frm_Main
         key.SetValue("TargetFormat", type)
         key.SetValue("PaperIndex", Papertype)
         key.Close()
-        FileType = New VcFileType()
         ' The combo only exists after InitializeComponent, so its items can only be added here.
         ' Any saved index can only be applied once this list is filled.
-        cmb_TargetFormat.Items.AddRange(FileType.GetNames())            'Füllt Combobox mit Namen der Grafikformate, für die es DLLs gibt.
+        cmb_TargetFormat.Items.AddRange(New VcFileType().GetNames())            'Füllt Combobox mit Namen der Grafikformate, für die es DLLs gibt.
         ' GetFullPath resolves against the current working directory, not the program folder. A
         ' start from another directory points help at a file that may not exist there.
         HelpProvider1.HelpNamespace = System.IO.Path.GetFullPath("VcAutoConvert.chm")
