@@ -364,28 +364,28 @@ Partial Public Class frm_Main
     End Sub
 
     Private Sub WriteINIReg()
-        Dim Convert As RegistryKey
+        Dim Export As RegistryKey
 
         ' This follows the same rules and values as WriteINIFile, but in the current user's hive
         ' under a different key. Height and width are stored as text here, while
         ' txt_UserWidth_TextChanged stores the width as an integer.
-        Convert = Registry.CurrentUser.OpenSubKey("software\\TALSAREN\\VcView Convert\\Export", True)
+        Export = Registry.CurrentUser.OpenSubKey("software\\TALSAREN\\VcView Convert\\Export", True)
         If cmb_TargetFormat.SelectedIndex < 10 Then
-            Convert.SetValue("RasterBitsPerPixel", CInt(ColorDepth))
-            Convert.SetValue("RasterDPI", System.Convert.ToInt32(NumericUpDown1.Value))
+            Export.SetValue("RasterBitsPerPixel", CInt(ColorDepth))
+            Export.SetValue("RasterDPI", System.Convert.ToInt32(NumericUpDown1.Value))
         End If
         If chk_OrigSize.Checked Then
-            Convert.SetValue("Scale", 100)
-            Convert.SetValue("ScalingType", 0)
+            Export.SetValue("Scale", 100)
+            Export.SetValue("ScalingType", 0)
         ElseIf Not chk_OrigSize.Checked And cmb_PaperSize.SelectedIndex > 0 Then
-            Convert.SetValue("ScalingType", 1)
-            Convert.SetValue("PaperIndex", cmb_PaperSize.SelectedIndex)
+            Export.SetValue("ScalingType", 1)
+            Export.SetValue("PaperIndex", cmb_PaperSize.SelectedIndex)
         ElseIf Not chk_OrigSize.Checked And cmb_PaperSize.SelectedIndex = 0 Then
-            Convert.SetValue("ScalingType", 2)
-            Convert.SetValue("UserHeight", txt_UserHeight.Text)
-            Convert.SetValue("UserWidth", txt_UserWidth.Text)
+            Export.SetValue("ScalingType", 2)
+            Export.SetValue("UserHeight", txt_UserHeight.Text)
+            Export.SetValue("UserWidth", txt_UserWidth.Text)
         End If
-        Convert.Close()
+        Export.Close()
     End Sub
 
     Private Sub cmd_AddBatch_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmd_AddBatch.Click
@@ -534,13 +534,13 @@ Partial Public Class frm_Main
     End Sub
 
     Private Sub txt_OutputDir_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txt_OutputDir.TextChanged
-        Dim Convert As RegistryKey
+        Dim Batch As RegistryKey
 
         ' The same rule applies to the batch output folder, which is stored under the Batch key.
         If System.IO.Directory.Exists(txt_OutputDir.Text) Then
-            Convert = Registry.LocalMachine.OpenSubKey("software\\TALSAREN\\VcAutoConvert\\Batch", True)
-            Convert.SetValue("OutputDirectory", txt_OutputDir.Text)
-            Convert.Close()
+            Batch = Registry.LocalMachine.OpenSubKey("software\\TALSAREN\\VcAutoConvert\\Batch", True)
+            Batch.SetValue("OutputDirectory", txt_OutputDir.Text)
+            Batch.Close()
         End If
     End Sub
 
