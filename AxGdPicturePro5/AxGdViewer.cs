@@ -940,13 +940,13 @@ namespace AxGdPicturePro5
         public virtual void SetMouseIcon(string sIconPath)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("SetMouseIcon", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("SetMouseIcon", ActiveXInvokeKind.MethodInvoke);
             ocx.SetMouseIcon(sIconPath);
         }
         public virtual GdPictureStatus GetStat()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetStat", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetStat", ActiveXInvokeKind.MethodInvoke);
             return ocx.GetStat();
         }
         /// <summary>
@@ -955,37 +955,37 @@ namespace AxGdPicturePro5
         public virtual void DeleteHBitmap(int nHbitmap)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("DeleteHBitmap", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("DeleteHBitmap", ActiveXInvokeKind.MethodInvoke);
             ocx.DeleteHBitmap(nHbitmap);
         }
         public virtual int GetHBitmap()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetHBitmap", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetHBitmap", ActiveXInvokeKind.MethodInvoke);
             return ocx.GetHBitmap();
         }
         public virtual float GetWidthMM()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetWidthMM", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetWidthMM", ActiveXInvokeKind.MethodInvoke);
             return ocx.GetWidthMM();
         }
         public virtual float GetHeightMM()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetHeightMM", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetHeightMM", ActiveXInvokeKind.MethodInvoke);
             return ocx.GetHeightMM();
         }
         public virtual void SetItemMenuEnabled(int nIdxMenu, bool bEnabled)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("SetItemMenuEnabled", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("SetItemMenuEnabled", ActiveXInvokeKind.MethodInvoke);
             ocx.SetItemMenuEnabled(nIdxMenu, bEnabled);
         }
         public virtual void SetItemMenuCaption(int nIdxMenu, string sNewMenuCaption)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("SetItemMenuCaption", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("SetItemMenuCaption", ActiveXInvokeKind.MethodInvoke);
             ocx.SetItemMenuCaption(nIdxMenu, sNewMenuCaption);
         }
         /// <summary>
@@ -995,7 +995,7 @@ namespace AxGdPicturePro5
         public virtual void CtlRefresh()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("CtlRefresh", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("CtlRefresh", ActiveXInvokeKind.MethodInvoke);
             ocx.Refresh();
         }
         /// <summary>
@@ -1005,553 +1005,553 @@ namespace AxGdPicturePro5
         public virtual void CoordImageToObject(int nImageX, int nImageY, ref int nObjectX, ref int nObjectY)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("CoordImageToObject", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("CoordImageToObject", ActiveXInvokeKind.MethodInvoke);
             ocx.CoordImageToObject(nImageX, nImageY, ref nObjectX, ref nObjectY);
         }
         public virtual void CoordObjectToImage(int nObjectX, int nObjectY, ref int nImageX, ref int nImageY)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("CoordObjectToImage", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("CoordObjectToImage", ActiveXInvokeKind.MethodInvoke);
             ocx.CoordObjectToImage(nObjectX, nObjectY, ref nImageX, ref nImageY);
         }
         public virtual string IPTCTagGetValueString(int nTagNo)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("IPTCTagGetValueString", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("IPTCTagGetValueString", ActiveXInvokeKind.MethodInvoke);
             return ocx.IPTCTagGetValueString(nTagNo);
         }
         public virtual int IPTCTagGetID(int nTagNo)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("IPTCTagGetID", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("IPTCTagGetID", ActiveXInvokeKind.MethodInvoke);
             return ocx.IPTCTagGetID(nTagNo);
         }
         public virtual int ExifTagGetID(int nTagNo)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("ExifTagGetID", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("ExifTagGetID", ActiveXInvokeKind.MethodInvoke);
             return ocx.ExifTagGetID(nTagNo);
         }
         public virtual string ExifTagGetValue(int nTagNo)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("ExifTagGetValue", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("ExifTagGetValue", ActiveXInvokeKind.MethodInvoke);
             return ocx.ExifTagGetValue(nTagNo);
         }
         public virtual string ExifTagGetName(int nTagNo)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("ExifTagGetName", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("ExifTagGetName", ActiveXInvokeKind.MethodInvoke);
             return ocx.ExifTagGetName(nTagNo);
         }
         public virtual int IPTCTagCount()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("IPTCTagCount", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("IPTCTagCount", ActiveXInvokeKind.MethodInvoke);
             return ocx.IPTCTagCount();
         }
         public virtual int ExifTagCount()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("ExifTagCount", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("ExifTagCount", ActiveXInvokeKind.MethodInvoke);
             return ocx.ExifTagCount();
         }
         public virtual void Clear()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("Clear", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("Clear", ActiveXInvokeKind.MethodInvoke);
             ocx.Clear();
         }
         public virtual double GetVersion()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetVersion", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetVersion", ActiveXInvokeKind.MethodInvoke);
             return ocx.GetVersion();
         }
         public virtual int GetLicenseMode()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetLicenseMode", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetLicenseMode", ActiveXInvokeKind.MethodInvoke);
             return ocx.GetLicenseMode();
         }
         public virtual double GetMaxZoom()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetMaxZoom", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetMaxZoom", ActiveXInvokeKind.MethodInvoke);
             return ocx.GetMaxZoom();
         }
         public virtual int GetImageLeft()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetImageLeft", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetImageLeft", ActiveXInvokeKind.MethodInvoke);
             return ocx.GetImageLeft();
         }
         public virtual int GetImageTop()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetImageTop", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetImageTop", ActiveXInvokeKind.MethodInvoke);
             return ocx.GetImageTop();
         }
         public virtual int GetMouseY()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetMouseY", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetMouseY", ActiveXInvokeKind.MethodInvoke);
             return ocx.GetMouseY();
         }
         public virtual int GetMouseX()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetMouseX", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetMouseX", ActiveXInvokeKind.MethodInvoke);
             return ocx.GetMouseX();
         }
         public virtual void CenterOnRect()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("CenterOnRect", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("CenterOnRect", ActiveXInvokeKind.MethodInvoke);
             ocx.CenterOnRect();
         }
         public virtual bool PrintImageBySize2Printer(string sPrinterName, float nDstX, float nDstY, float nWidth, float nHeight)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintImageBySize2Printer", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintImageBySize2Printer", ActiveXInvokeKind.MethodInvoke);
             return ocx.PrintImageBySize2Printer(sPrinterName, nDstX, nDstY, nWidth, nHeight);
         }
         public virtual bool PrintImage2Printer(string sPrinterName)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintImage2Printer", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintImage2Printer", ActiveXInvokeKind.MethodInvoke);
             return ocx.PrintImage2Printer(sPrinterName);
         }
         public virtual void PrintImageBySize(float nDstX, float nDstY, float nWidth, float nHeight)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintImageBySize", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintImageBySize", ActiveXInvokeKind.MethodInvoke);
             ocx.PrintImageBySize(nDstX, nDstY, nWidth, nHeight);
         }
         public virtual void PrintImageFit()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintImageFit", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintImageFit", ActiveXInvokeKind.MethodInvoke);
             ocx.PrintImageFit();
         }
         public virtual void PrintImage()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintImage", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintImage", ActiveXInvokeKind.MethodInvoke);
             ocx.PrintImage();
         }
         public virtual bool PrintImageDialogBySize(float nDstX, float nDstY, float nWidth, float nHeight)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintImageDialogBySize", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintImageDialogBySize", ActiveXInvokeKind.MethodInvoke);
             return ocx.PrintImageDialogBySize(nDstX, nDstY, nWidth, nHeight);
         }
         public virtual bool PrintImageDialogFit()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintImageDialogFit", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintImageDialogFit", ActiveXInvokeKind.MethodInvoke);
             return ocx.PrintImageDialogFit();
         }
         public virtual bool PrintImageDialog()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintImageDialog", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintImageDialog", ActiveXInvokeKind.MethodInvoke);
             return ocx.PrintImageDialog();
         }
         public virtual int PrintGetPaperSize()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintGetPaperSize", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintGetPaperSize", ActiveXInvokeKind.MethodInvoke);
             return ocx.PrintGetPaperSize();
         }
         public virtual void PrintSetStdPaperSize(int nPaperSize)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintSetStdPaperSize", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintSetStdPaperSize", ActiveXInvokeKind.MethodInvoke);
             ocx.PrintSetStdPaperSize(nPaperSize);
         }
         public virtual string PrintGetPrinterName(int nPrinterNo)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintGetPrinterName", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintGetPrinterName", ActiveXInvokeKind.MethodInvoke);
             return ocx.PrintGetPrinterName(nPrinterNo);
         }
         public virtual int PrintGetPrintersCount()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintGetPrintersCount", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintGetPrintersCount", ActiveXInvokeKind.MethodInvoke);
             return ocx.PrintGetPrintersCount();
         }
         public virtual void PrintGetMargins(ref float nLeftMargin, ref float nTopMargin)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintGetMargins", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintGetMargins", ActiveXInvokeKind.MethodInvoke);
             ocx.PrintGetMargins(ref nLeftMargin, ref nTopMargin);
         }
         public virtual string PrintGetActivePrinter()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintGetActivePrinter", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintGetActivePrinter", ActiveXInvokeKind.MethodInvoke);
             return ocx.PrintGetActivePrinter();
         }
         public virtual void PrintSetFromToPage(int nFrom, int nTo)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintSetFromToPage", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintSetFromToPage", ActiveXInvokeKind.MethodInvoke);
             ocx.PrintSetFromToPage(nFrom, nTo);
         }
         public virtual bool PrintSetActivePrinter(string sPrinterName)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintSetActivePrinter", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintSetActivePrinter", ActiveXInvokeKind.MethodInvoke);
             return ocx.PrintSetActivePrinter(sPrinterName);
         }
         public virtual int PrintGetDuplexMode()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintGetDuplexMode", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintGetDuplexMode", ActiveXInvokeKind.MethodInvoke);
             return ocx.PrintGetDuplexMode();
         }
         public virtual void PrintSetDuplexMode(int nDuplexMode)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintSetDuplexMode", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintSetDuplexMode", ActiveXInvokeKind.MethodInvoke);
             ocx.PrintSetDuplexMode(nDuplexMode);
         }
         public virtual PrinterStatus PrintGetStat()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintGetStat", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintGetStat", ActiveXInvokeKind.MethodInvoke);
             return ocx.PrintGetStat();
         }
         public virtual int PrintGetCopies()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintGetCopies", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintGetCopies", ActiveXInvokeKind.MethodInvoke);
             return ocx.PrintGetCopies();
         }
         public virtual void PrintSetCopies(int nCopies)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintSetCopies", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintSetCopies", ActiveXInvokeKind.MethodInvoke);
             ocx.PrintSetCopies(nCopies);
         }
         public virtual void PrintSetColorMode(int nColorMode)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintSetColorMode", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintSetColorMode", ActiveXInvokeKind.MethodInvoke);
             ocx.PrintSetColorMode(nColorMode);
         }
         public virtual int PrintGetColorMode()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintGetColorMode", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintGetColorMode", ActiveXInvokeKind.MethodInvoke);
             return ocx.PrintGetColorMode();
         }
         public virtual void PrintSetQuality(PrintQuality nQuality)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintSetQuality", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintSetQuality", ActiveXInvokeKind.MethodInvoke);
             ocx.PrintSetQuality(nQuality);
         }
         public virtual void PrintSetDocumentName(string sDocumentName)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintSetDocumentName", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintSetDocumentName", ActiveXInvokeKind.MethodInvoke);
             ocx.PrintSetDocumentName(sDocumentName);
         }
         public virtual string PrintGetDocumentName()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintGetDocumentName", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintGetDocumentName", ActiveXInvokeKind.MethodInvoke);
             return ocx.PrintGetDocumentName();
         }
         public virtual PrintQuality PrintGetQuality()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintGetQuality", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintGetQuality", ActiveXInvokeKind.MethodInvoke);
             return ocx.PrintGetQuality();
         }
         public virtual void PrintSetOrientation(short nOrientation)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintSetOrientation", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintSetOrientation", ActiveXInvokeKind.MethodInvoke);
             ocx.PrintSetOrientation(nOrientation);
         }
         public virtual void PrintSetImageAlignment(int nImageAlignment)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintSetImageAlignment", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintSetImageAlignment", ActiveXInvokeKind.MethodInvoke);
             ocx.PrintSetImageAlignment(nImageAlignment);
         }
         public virtual int PrintGetImageAlignment()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintGetImageAlignment", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintGetImageAlignment", ActiveXInvokeKind.MethodInvoke);
             return ocx.PrintGetImageAlignment();
         }
         public virtual float PrintGetPaperWidth()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintGetPaperWidth", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintGetPaperWidth", ActiveXInvokeKind.MethodInvoke);
             return ocx.PrintGetPaperWidth();
         }
         public virtual float PrintGetPaperHeight()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintGetPaperHeight", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintGetPaperHeight", ActiveXInvokeKind.MethodInvoke);
             return ocx.PrintGetPaperHeight();
         }
         public virtual int PrintGetPaperBin()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintGetPaperBin", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintGetPaperBin", ActiveXInvokeKind.MethodInvoke);
             return ocx.PrintGetPaperBin();
         }
         public virtual bool PrintSetPaperBin(int nPaperBin)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintSetPaperBin", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintSetPaperBin", ActiveXInvokeKind.MethodInvoke);
             return ocx.PrintSetPaperBin(nPaperBin);
         }
         public virtual void PrintSetUserPaperSize(float nPaperWidth, float nPaperHeight)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintSetUserPaperSize", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintSetUserPaperSize", ActiveXInvokeKind.MethodInvoke);
             ocx.PrintSetUserPaperSize(nPaperWidth, nPaperHeight);
         }
         public virtual void PrintSetAutoRotation(bool bAutoRotation)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PrintSetAutoRotation", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PrintSetAutoRotation", ActiveXInvokeKind.MethodInvoke);
             ocx.PrintSetAutoRotation(bAutoRotation);
         }
         public virtual GdPictureStatus ZoomArea(int nLeft, int nTop, int nWidth, int nHeight)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("ZoomArea", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("ZoomArea", ActiveXInvokeKind.MethodInvoke);
             return ocx.ZoomArea(nLeft, nTop, nWidth, nHeight);
         }
         public virtual GdPictureStatus ZoomRect()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("ZoomRect", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("ZoomRect", ActiveXInvokeKind.MethodInvoke);
             return ocx.ZoomRect();
         }
         public virtual void SetHVScrollBarPosition(int nNewHPosition, int nNewVPosition)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("SetHVScrollBarPosition", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("SetHVScrollBarPosition", ActiveXInvokeKind.MethodInvoke);
             ocx.SetHVScrollBarPosition(nNewHPosition, nNewVPosition);
         }
         public virtual void SetVScrollBarPosition(int nNewVPosition)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("SetVScrollBarPosition", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("SetVScrollBarPosition", ActiveXInvokeKind.MethodInvoke);
             ocx.SetVScrollBarPosition(nNewVPosition);
         }
         public virtual void SetHScrollBarPosition(int nNewHPosition)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("SetHScrollBarPosition", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("SetHScrollBarPosition", ActiveXInvokeKind.MethodInvoke);
             ocx.SetHScrollBarPosition(nNewHPosition);
         }
         public virtual int GetVScrollBarPosition()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetVScrollBarPosition", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetVScrollBarPosition", ActiveXInvokeKind.MethodInvoke);
             return ocx.GetVScrollBarPosition();
         }
         public virtual int GetHScrollBarPosition()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetHScrollBarPosition", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetHScrollBarPosition", ActiveXInvokeKind.MethodInvoke);
             return ocx.GetHScrollBarPosition();
         }
         public virtual int GetVScrollBarMaxPosition()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetVScrollBarMaxPosition", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetVScrollBarMaxPosition", ActiveXInvokeKind.MethodInvoke);
             return ocx.GetVScrollBarMaxPosition();
         }
         public virtual int GetHScrollBarMaxPosition()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetHScrollBarMaxPosition", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetHScrollBarMaxPosition", ActiveXInvokeKind.MethodInvoke);
             return ocx.GetHScrollBarMaxPosition();
         }
         public virtual GdPictureStatus SetNativeImage(int nImageID)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("SetNativeImage", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("SetNativeImage", ActiveXInvokeKind.MethodInvoke);
             return ocx.SetNativeImage(nImageID);
         }
         public virtual int GetNativeImage()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetNativeImage", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetNativeImage", ActiveXInvokeKind.MethodInvoke);
             return ocx.GetNativeImage();
         }
         public virtual void SetBackGroundColor(int nRGBColor)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("SetBackGroundColor", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("SetBackGroundColor", ActiveXInvokeKind.MethodInvoke);
             ocx.SetBackGroundColor(nRGBColor);
         }
         public virtual GdPictureStatus FlipX270()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("FlipX270", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("FlipX270", ActiveXInvokeKind.MethodInvoke);
             return ocx.FlipX270();
         }
         public virtual GdPictureStatus FlipX180()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("FlipX180", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("FlipX180", ActiveXInvokeKind.MethodInvoke);
             return ocx.FlipX180();
         }
         public virtual GdPictureStatus FlipX90()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("FlipX90", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("FlipX90", ActiveXInvokeKind.MethodInvoke);
             return ocx.FlipX90();
         }
         public virtual GdPictureStatus FlipX()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("FlipX", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("FlipX", ActiveXInvokeKind.MethodInvoke);
             return ocx.FlipX();
         }
         public virtual GdPictureStatus Rotate270()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("Rotate270", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("Rotate270", ActiveXInvokeKind.MethodInvoke);
             return ocx.Rotate270();
         }
         public virtual GdPictureStatus Rotate180()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("Rotate180", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("Rotate180", ActiveXInvokeKind.MethodInvoke);
             return ocx.Rotate180();
         }
         public virtual GdPictureStatus Rotate90()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("Rotate90", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("Rotate90", ActiveXInvokeKind.MethodInvoke);
             return ocx.Rotate90();
         }
         public virtual GdPictureStatus Redraw()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("Redraw", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("Redraw", ActiveXInvokeKind.MethodInvoke);
             return ocx.Redraw();
         }
         public virtual int GetTotalFrame()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetTotalFrame", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetTotalFrame", ActiveXInvokeKind.MethodInvoke);
             return ocx.GetTotalFrame();
         }
         public virtual void CopyRegion2Clipboard(int nSrcLeft, int nSrcTop, int nWidth, int nHeight)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("CopyRegion2Clipboard", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("CopyRegion2Clipboard", ActiveXInvokeKind.MethodInvoke);
             ocx.CopyRegion2Clipboard(nSrcLeft, nSrcTop, nWidth, nHeight);
         }
         public virtual void Copy2Clipboard()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("Copy2Clipboard", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("Copy2Clipboard", ActiveXInvokeKind.MethodInvoke);
             ocx.Copy2Clipboard();
         }
         public virtual bool SetLicenseNumber(string sKey)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("SetLicenseNumber", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("SetLicenseNumber", ActiveXInvokeKind.MethodInvoke);
             return ocx.SetLicenseNumber(sKey);
         }
         public virtual GdPictureStatus SetZoomControl()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("SetZoomControl", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("SetZoomControl", ActiveXInvokeKind.MethodInvoke);
             return ocx.SetZoomControl();
         }
         public virtual GdPictureStatus SetZoomHeightControl()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("SetZoomHeightControl", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("SetZoomHeightControl", ActiveXInvokeKind.MethodInvoke);
             return ocx.SetZoomHeightControl();
         }
         public virtual GdPictureStatus SetZoomWidthControl()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("SetZoomWidthControl", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("SetZoomWidthControl", ActiveXInvokeKind.MethodInvoke);
             return ocx.SetZoomWidthControl();
         }
         public virtual GdPictureStatus SetZoomFitControl()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("SetZoomFitControl", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("SetZoomFitControl", ActiveXInvokeKind.MethodInvoke);
             return ocx.SetZoomFitControl();
         }
         public virtual GdPictureStatus SetZoom100()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("SetZoom100", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("SetZoom100", ActiveXInvokeKind.MethodInvoke);
             return ocx.SetZoom100();
         }
         public virtual void ClearRect()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("ClearRect", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("ClearRect", ActiveXInvokeKind.MethodInvoke);
             ocx.ClearRect();
         }
         public virtual GdPictureStatus SetZoom(float nZoomPercent)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("SetZoom", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("SetZoom", ActiveXInvokeKind.MethodInvoke);
             return ocx.SetZoom(nZoomPercent);
         }
         public virtual GdPictureStatus ZoomOUT()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("ZoomOUT", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("ZoomOUT", ActiveXInvokeKind.MethodInvoke);
             return ocx.ZoomOUT();
         }
         public virtual GdPictureStatus ZoomIN()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("ZoomIN", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("ZoomIN", ActiveXInvokeKind.MethodInvoke);
             return ocx.ZoomIN();
         }
         public virtual GdPictureStatus DisplayFromGdiDib(int nGdiDibRef)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("DisplayFromGdiDib", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("DisplayFromGdiDib", ActiveXInvokeKind.MethodInvoke);
             return ocx.DisplayFromGdiDib(nGdiDibRef);
         }
         public virtual GdPictureStatus DisplayFromClipboardData()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("DisplayFromClipboardData", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("DisplayFromClipboardData", ActiveXInvokeKind.MethodInvoke);
             return ocx.DisplayFromClipboardData();
         }
         public virtual GdPictureStatus DisplayFromHBitmap(int nHbitmap)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("DisplayFromHBitmap", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("DisplayFromHBitmap", ActiveXInvokeKind.MethodInvoke);
             return ocx.DisplayFromHBitmap(nHbitmap);
         }
         public virtual GdPictureStatus DisplayFromGdPictureImage(int nImageID)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("DisplayFromGdPictureImage", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("DisplayFromGdPictureImage", ActiveXInvokeKind.MethodInvoke);
             return ocx.DisplayFromGdPictureImage(nImageID);
         }
         public virtual GdPictureStatus DisplayFromPdfFile(string sPdfFilePath)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("DisplayFromPdfFile", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("DisplayFromPdfFile", ActiveXInvokeKind.MethodInvoke);
             // Reflection is used so that Missing.Value can be passed for the omitted password,
             // which lets the COM side apply its optional-parameter default instead of receiving a
             // null string.
@@ -1560,20 +1560,20 @@ namespace AxGdPicturePro5
         public virtual GdPictureStatus DisplayFromPdfFile(string sPdfFilePath, string sPassword)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("DisplayFromPdfFile", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("DisplayFromPdfFile", ActiveXInvokeKind.MethodInvoke);
             // The password is passed exactly as given.
             return ocx.DisplayFromPdfFile(sPdfFilePath, sPassword);
         }
         public virtual GdPictureStatus DisplayFromFileICM(string sFilePath)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("DisplayFromFileICM", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("DisplayFromFileICM", ActiveXInvokeKind.MethodInvoke);
             return ocx.DisplayFromFileICM(sFilePath);
         }
         public virtual GdPictureStatus DisplayFromFile(string sFilePath)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("DisplayFromFile", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("DisplayFromFile", ActiveXInvokeKind.MethodInvoke);
             return ocx.DisplayFromFile(sFilePath);
         }
         /// <summary>
@@ -1583,44 +1583,44 @@ namespace AxGdPicturePro5
         public virtual int DisplayFromByteArrayICM(ref System.Array arBytes)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("DisplayFromByteArrayICM", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("DisplayFromByteArrayICM", ActiveXInvokeKind.MethodInvoke);
             return ocx.DisplayFromByteArrayICM(ref arBytes);
         }
         public virtual int DisplayFromByteArray(ref System.Array arBytes)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("DisplayFromByteArray", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("DisplayFromByteArray", ActiveXInvokeKind.MethodInvoke);
             return ocx.DisplayFromByteArray(ref arBytes);
         }
         public virtual GdPictureStatus DisplayFromURL(string sHost, string sPath)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("DisplayFromURL", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("DisplayFromURL", ActiveXInvokeKind.MethodInvoke);
             // With no port given, this uses 80.
             return ocx.DisplayFromURL(sHost, sPath, 80);
         }
         public virtual GdPictureStatus DisplayFromURL(string sHost, string sPath, int nHTTPPort)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("DisplayFromURL", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("DisplayFromURL", ActiveXInvokeKind.MethodInvoke);
             return ocx.DisplayFromURL(sHost, sPath, nHTTPPort);
         }
         public virtual void SetFtpPassiveMode(bool bPassiveMode)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("SetFtpPassiveMode", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("SetFtpPassiveMode", ActiveXInvokeKind.MethodInvoke);
             ocx.SetFtpPassiveMode(bPassiveMode);
         }
         public virtual void SetHttpTransfertBufferSize(int nBuffersize)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("SetHttpTransfertBufferSize", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("SetHttpTransfertBufferSize", ActiveXInvokeKind.MethodInvoke);
             ocx.SetHttpTransfertBufferSize(nBuffersize);
         }
         public virtual GdPictureStatus DisplayFromFTP(string sHost, string sPath)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("DisplayFromFTP", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("DisplayFromFTP", ActiveXInvokeKind.MethodInvoke);
             // The login and password are left as Missing.Value so the COM defaults apply. The port
             // is fixed at 21.
             return (GdPictureStatus)typeof(_GdViewer).GetMethod("DisplayFromFTP").Invoke(ocx, new object[] { sHost, sPath, System.Reflection.Missing.Value, System.Reflection.Missing.Value, 21 });
@@ -1628,49 +1628,49 @@ namespace AxGdPicturePro5
         public virtual GdPictureStatus DisplayFromFTP(string sHost, string sPath, string sLogin, string sPassword, int nFTPPort)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("DisplayFromFTP", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("DisplayFromFTP", ActiveXInvokeKind.MethodInvoke);
             return ocx.DisplayFromFTP(sHost, sPath, sLogin, sPassword, nFTPPort);
         }
         public virtual void DisplayFromURLStop()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("DisplayFromURLStop", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("DisplayFromURLStop", ActiveXInvokeKind.MethodInvoke);
             ocx.DisplayFromURLStop();
         }
         public virtual GdPictureStatus DisplayFromStreamICM(Object oStream)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("DisplayFromStreamICM", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("DisplayFromStreamICM", ActiveXInvokeKind.MethodInvoke);
             return ocx.DisplayFromStreamICM(oStream);
         }
         public virtual GdPictureStatus DisplayFromStream(Object oStream)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("DisplayFromStream", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("DisplayFromStream", ActiveXInvokeKind.MethodInvoke);
             return ocx.DisplayFromStream(oStream);
         }
         public virtual void StopGif()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("StopGif", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("StopGif", ActiveXInvokeKind.MethodInvoke);
             ocx.StopGif();
         }
         public virtual GdPictureStatus PlayGif()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("PlayGif", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("PlayGif", ActiveXInvokeKind.MethodInvoke);
             return ocx.PlayGif();
         }
         public virtual void SetRectValuesObject(int nLeft, int nTop, int nWidth, int nHeight)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("SetRectValuesObject", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("SetRectValuesObject", ActiveXInvokeKind.MethodInvoke);
             ocx.SetRectValuesObject(nLeft, nTop, nWidth, nHeight);
         }
         public virtual void SetRectValues(int nLeft, int nTop, int nWidth, int nHeight)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("SetRectValues", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("SetRectValues", ActiveXInvokeKind.MethodInvoke);
             ocx.SetRectValues(nLeft, nTop, nWidth, nHeight);
         }
         /// <summary>
@@ -1680,85 +1680,85 @@ namespace AxGdPicturePro5
         public virtual void GetRectValuesObject(ref int nLeft, ref int nTop, ref int nWidth, ref int nHeight)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetRectValuesObject", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetRectValuesObject", ActiveXInvokeKind.MethodInvoke);
             ocx.GetRectValuesObject(ref nLeft, ref nTop, ref nWidth, ref nHeight);
         }
         public virtual void SetRectValuesMM(float nLeft, float nTop, float nWidth, float nHeight)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("SetRectValuesMM", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("SetRectValuesMM", ActiveXInvokeKind.MethodInvoke);
             ocx.SetRectValuesMM(nLeft, nTop, nWidth, nHeight);
         }
         public virtual void GetRectValuesMM(ref float nLeft, ref float nTop, ref float nWidth, ref float nHeight)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetRectValuesMM", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetRectValuesMM", ActiveXInvokeKind.MethodInvoke);
             ocx.GetRectValuesMM(ref nLeft, ref nTop, ref nWidth, ref nHeight);
         }
         public virtual int GetRectWidth()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetRectWidth", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetRectWidth", ActiveXInvokeKind.MethodInvoke);
             return ocx.GetRectWidth();
         }
         public virtual int GetRectHeight()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetRectHeight", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetRectHeight", ActiveXInvokeKind.MethodInvoke);
             return ocx.GetRectHeight();
         }
         public virtual int GetRectY()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetRectY", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetRectY", ActiveXInvokeKind.MethodInvoke);
             return ocx.GetRectY();
         }
         public virtual int GetRectX()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetRectX", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetRectX", ActiveXInvokeKind.MethodInvoke);
             return ocx.GetRectX();
         }
         public virtual void GetRectValues(ref int nLeft, ref int nTop, ref int nWidth, ref int nHeight)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetRectValues", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetRectValues", ActiveXInvokeKind.MethodInvoke);
             ocx.GetRectValues(ref nLeft, ref nTop, ref nWidth, ref nHeight);
         }
         public virtual void GetDisplayedAreaMM(ref float nLeft, ref float nTop, ref float nWidth, ref float nHeight)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetDisplayedAreaMM", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetDisplayedAreaMM", ActiveXInvokeKind.MethodInvoke);
             ocx.GetDisplayedAreaMM(ref nLeft, ref nTop, ref nWidth, ref nHeight);
         }
         public virtual void GetDisplayedArea(ref int nLeft, ref int nTop, ref int nWidth, ref int nHeight)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("GetDisplayedArea", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("GetDisplayedArea", ActiveXInvokeKind.MethodInvoke);
             ocx.GetDisplayedArea(ref nLeft, ref nTop, ref nWidth, ref nHeight);
         }
         public virtual bool isRectDrawed()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("isRectDrawed", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("isRectDrawed", ActiveXInvokeKind.MethodInvoke);
             return ocx.isRectDrawed();
         }
         public virtual void ImageClosed()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("ImageClosed", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("ImageClosed", ActiveXInvokeKind.MethodInvoke);
             ocx.ImageClosed();
         }
         public virtual void CloseImageEx()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("CloseImageEx", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("CloseImageEx", ActiveXInvokeKind.MethodInvoke);
             ocx.CloseImageEx();
         }
         public virtual void CloseImage()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("CloseImage", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("CloseImage", ActiveXInvokeKind.MethodInvoke);
             ocx.CloseImage();
         }
         /// <summary>
@@ -1768,43 +1768,43 @@ namespace AxGdPicturePro5
         public virtual GdPictureStatus DisplayFromStdPicture(ref stdole.StdPicture oStdPicture)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("DisplayFromStdPicture", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("DisplayFromStdPicture", ActiveXInvokeKind.MethodInvoke);
             return ocx.DisplayFromStdPicture(ref oStdPicture);
         }
         public virtual GdPictureStatus DisplayFrame(int nFrame)
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("DisplayFrame", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("DisplayFrame", ActiveXInvokeKind.MethodInvoke);
             return ocx.DisplayFrame(nFrame);
         }
         public virtual GdPictureStatus DisplayLastFrame()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("DisplayLastFrame", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("DisplayLastFrame", ActiveXInvokeKind.MethodInvoke);
             return ocx.DisplayLastFrame();
         }
         public virtual GdPictureStatus DisplayFirstFrame()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("DisplayFirstFrame", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("DisplayFirstFrame", ActiveXInvokeKind.MethodInvoke);
             return ocx.DisplayFirstFrame();
         }
         public virtual GdPictureStatus DisplayPreviousFrame()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("DisplayPreviousFrame", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("DisplayPreviousFrame", ActiveXInvokeKind.MethodInvoke);
             return ocx.DisplayPreviousFrame();
         }
         public virtual GdPictureStatus DisplayNextFrame()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("DisplayNextFrame", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("DisplayNextFrame", ActiveXInvokeKind.MethodInvoke);
             return ocx.DisplayNextFrame();
         }
         public virtual void Terminate()
         {
             if (ocx == null)
-                throw new InvalidActiveXStateException("Terminate", ActiveXInvokeKind.MethodInvocation);
+                throw new InvalidActiveXStateException("Terminate", ActiveXInvokeKind.MethodInvoke);
             ocx.Terminate();
         }
         /// <summary>

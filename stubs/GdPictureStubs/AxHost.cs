@@ -39,7 +39,6 @@ namespace AxGdPicturePro5
         public enum ActiveXInvokeKind
         {
             MethodInvoke = 0,
-            MethodInvocation = MethodInvoke,
             PropertyGet = 1,
             PropertySet = 2
         }
