@@ -1860,140 +1860,140 @@ namespace AxGdPicturePro5
         {
             if (PaintControl != null)
             {
-                PaintControl(sender, (System.EventArgs)e);
+                PaintControl(sender, e);
             }
         }
         internal void RaiseOnResizeControl(object sender, System.EventArgs e)
         {
             if (ResizeControl != null)
             {
-                ResizeControl(sender, (System.EventArgs)e);
+                ResizeControl(sender, e);
             }
         }
         internal void RaiseOnMouseUpControl(object sender, __GdViewer_MouseUpControlEvent e)
         {
             if (MouseUpControl != null)
             {
-                MouseUpControl(sender, (__GdViewer_MouseUpControlEvent)e);
+                MouseUpControl(sender, e);
             }
         }
         internal void RaiseOnMouseDownControl(object sender, __GdViewer_MouseDownControlEvent e)
         {
             if (MouseDownControl != null)
             {
-                MouseDownControl(sender, (__GdViewer_MouseDownControlEvent)e);
+                MouseDownControl(sender, e);
             }
         }
         internal void RaiseOnDblClickControl(object sender, System.EventArgs e)
         {
             if (DblClickControl != null)
             {
-                DblClickControl(sender, (System.EventArgs)e);
+                DblClickControl(sender, e);
             }
         }
         internal void RaiseOnClickControl(object sender, System.EventArgs e)
         {
             if (ClickControl != null)
             {
-                ClickControl(sender, (System.EventArgs)e);
+                ClickControl(sender, e);
             }
         }
         internal void RaiseOnMouseMoveControl(object sender, __GdViewer_MouseMoveControlEvent e)
         {
             if (MouseMoveControl != null)
             {
-                MouseMoveControl(sender, (__GdViewer_MouseMoveControlEvent)e);
+                MouseMoveControl(sender, e);
             }
         }
         internal void RaiseOnKeyDownControl(object sender, __GdViewer_KeyDownControlEvent e)
         {
             if (KeyDownControl != null)
             {
-                KeyDownControl(sender, (__GdViewer_KeyDownControlEvent)e);
+                KeyDownControl(sender, e);
             }
         }
         internal void RaiseOnKeyUpControl(object sender, __GdViewer_KeyUpControlEvent e)
         {
             if (KeyUpControl != null)
             {
-                KeyUpControl(sender, (__GdViewer_KeyUpControlEvent)e);
+                KeyUpControl(sender, e);
             }
         }
         internal void RaiseOnKeyPressControl(object sender, __GdViewer_KeyPressControlEvent e)
         {
             if (KeyPressControl != null)
             {
-                KeyPressControl(sender, (__GdViewer_KeyPressControlEvent)e);
+                KeyPressControl(sender, e);
             }
         }
         internal void RaiseOnDisplay(object sender, System.EventArgs e)
         {
             if (Display != null)
             {
-                Display(sender, (System.EventArgs)e);
+                Display(sender, e);
             }
         }
         internal void RaiseOnPictureChanged(object sender, System.EventArgs e)
         {
             if (PictureChanged != null)
             {
-                PictureChanged(sender, (System.EventArgs)e);
+                PictureChanged(sender, e);
             }
         }
         internal void RaiseOnPictureChange(object sender, System.EventArgs e)
         {
             if (PictureChange != null)
             {
-                PictureChange(sender, (System.EventArgs)e);
+                PictureChange(sender, e);
             }
         }
         internal void RaiseOnFilesDrop(object sender, __GdViewer_FilesDropEvent e)
         {
             if (FilesDrop != null)
             {
-                FilesDrop(sender, (__GdViewer_FilesDropEvent)e);
+                FilesDrop(sender, e);
             }
         }
         internal void RaiseOnFileDrop(object sender, __GdViewer_FileDropEvent e)
         {
             if (FileDrop != null)
             {
-                FileDrop(sender, (__GdViewer_FileDropEvent)e);
+                FileDrop(sender, e);
             }
         }
         internal void RaiseOnPageChange(object sender, System.EventArgs e)
         {
             if (PageChange != null)
             {
-                PageChange(sender, (System.EventArgs)e);
+                PageChange(sender, e);
             }
         }
         internal void RaiseOnRotation(object sender, __GdViewer_RotationEvent e)
         {
             if (Rotation != null)
             {
-                Rotation(sender, (__GdViewer_RotationEvent)e);
+                Rotation(sender, e);
             }
         }
         internal void RaiseOnScrollControl(object sender, System.EventArgs e)
         {
             if (ScrollControl != null)
             {
-                ScrollControl(sender, (System.EventArgs)e);
+                ScrollControl(sender, e);
             }
         }
         internal void RaiseOnZoomChange(object sender, System.EventArgs e)
         {
             if (ZoomChange != null)
             {
-                ZoomChange(sender, (System.EventArgs)e);
+                ZoomChange(sender, e);
             }
         }
         internal void RaiseOnDataReceived(object sender, __GdViewer_DataReceivedEvent e)
         {
             if (DataReceived != null)
             {
-                DataReceived(sender, (__GdViewer_DataReceivedEvent)e);
+                DataReceived(sender, e);
             }
         }
     }
