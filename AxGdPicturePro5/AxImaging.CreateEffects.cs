@@ -57,21 +57,18 @@ namespace AxGdPicturePro5 {
             // The port is always 21 here, as a boxed int, so it matches the Int32 port parameter
             // of the five-argument overload.
             paramsArray[4] = 21;
-            // The argument array is passed by reference to Invoke, so any by-ref parameters the
-            // control writes back would appear in this same array.
-            object[] paramArrayRef = paramsArray;
             // The method is looked up on the _Imaging interface type rather than on the runtime
             // type of ocx. This keeps the lookup on the interface that declares
             // CreateImageFromFTP.
-            Type t = typeof(GdPicturePro5._Imaging);
+            Type targetType = typeof(GdPicturePro5._Imaging);
             // GetMethod by name alone throws AmbiguousMatchException if the interface ever
             // declares more than one CreateImageFromFTP, and returns null if it declares none, so
-            // m.Invoke would then fail with a null reference.
-            System.Reflection.MethodInfo m = t.GetMethod("CreateImageFromFTP");
+            // methodInfo.Invoke would then fail with a null reference.
+            System.Reflection.MethodInfo methodInfo = targetType.GetMethod("CreateImageFromFTP");
             // Any exception raised by the control comes back wrapped in TargetInvocationException
             // rather than thrown directly as in the other overloads. The cast unboxes the result,
             // so a return value that is not a boxed int throws InvalidCastException.
-            int returnValue = ((int)(m.Invoke(ocx, paramArrayRef)));
+            int returnValue = ((int)(methodInfo.Invoke(ocx, paramsArray)));
             return returnValue;
         }
         

@@ -34,17 +34,17 @@ namespace AxGdPicturePro5
             // The call goes through reflection on the _Imaging interface because a direct call
             // cannot leave the optional arguments out. Passing Missing.Value through
             // MethodInfo.Invoke is how they are omitted.
-            System.Type typeFromHandle = typeof(GdPicturePro5._Imaging);
+            System.Type targetType = typeof(GdPicturePro5._Imaging);
             // The method is found by name alone. Renaming it on the interface makes GetMethod
             // return null, and the failure then shows up as a NullReferenceException on the next
             // line.
-            System.Reflection.MethodInfo curentMethod = typeFromHandle.GetMethod("PdfCreateFromMultipageTIFF");
+            System.Reflection.MethodInfo methodInfo = targetType.GetMethod("PdfCreateFromMultipageTIFF");
             // Any exception the control throws reaches the caller wrapped in a
             // TargetInvocationException, unlike the overloads that call the control directly. The
             // boxed result is unboxed straight to GdPictureStatus, so a null return would throw
             // here.
-            GdPicturePro5.GdPictureStatus retVal = ((GdPicturePro5.GdPictureStatus)(curentMethod.Invoke(this.ocx, paramsArray)));
-            return retVal;
+            GdPicturePro5.GdPictureStatus returnValue = ((GdPicturePro5.GdPictureStatus)(methodInfo.Invoke(this.ocx, paramsArray)));
+            return returnValue;
         }
         
         /// <summary>
@@ -78,13 +78,13 @@ namespace AxGdPicturePro5
                     System.Reflection.Missing.Value};
             // Reflection is used so the optional arguments can be left out, as in the short
             // PdfCreateFromMultipageTIFF overload.
-            System.Type typeFromHandle = typeof(GdPicturePro5._Imaging);
-            System.Reflection.MethodInfo curentMethod = typeFromHandle.GetMethod("PdfNewPdf");
+            System.Type targetType = typeof(GdPicturePro5._Imaging);
+            System.Reflection.MethodInfo methodInfo = targetType.GetMethod("PdfNewPdf");
             // The result is unboxed directly to bool, so a null return value would throw rather
             // than read as false. Errors from the control arrive wrapped in a
             // TargetInvocationException.
-            bool retVal = ((bool)(curentMethod.Invoke(this.ocx, paramsArray)));
-            return retVal;
+            bool returnValue = ((bool)(methodInfo.Invoke(this.ocx, paramsArray)));
+            return returnValue;
         }
         
         /// <summary>

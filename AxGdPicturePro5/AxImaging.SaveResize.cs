@@ -240,8 +240,8 @@ namespace AxGdPicturePro5 {
             // overload therefore surfaces failures differently from the direct-call overload below
             // it. The cast assumes the boxed return is a GdPictureStatus and throws
             // InvalidCastException if it is not.
-            GdPicturePro5.GdPictureStatus objectReturnValue = ((GdPicturePro5.GdPictureStatus)(methodInfo.Invoke(ocx, paramsArray)));
-            return objectReturnValue;
+            GdPicturePro5.GdPictureStatus returnValue = ((GdPicturePro5.GdPictureStatus)(methodInfo.Invoke(ocx, paramsArray)));
+            return returnValue;
         }
         /// <summary>
         /// Explicit-credentials overload. Here the call goes through the interface directly, so
@@ -336,8 +336,8 @@ namespace AxGdPicturePro5 {
             // Unlike most save methods here, SaveAsPDF returns a bool rather than a
             // GdPictureStatus. Exceptions raised inside the control arrive wrapped in
             // TargetInvocationException.
-            bool objectReturnValue = ((bool)(methodInfo.Invoke(ocx, paramsArray)));
-            return objectReturnValue;
+            bool returnValue = ((bool)(methodInfo.Invoke(ocx, paramsArray)));
+            return returnValue;
         }
         public virtual bool SaveAsPDF(string sFilePath, string sTitle, string sCreator, string sAuthor, string sProducer) {
             if ((ocx == null)) {

@@ -1128,14 +1128,11 @@ namespace AxGdPicturePro5
 			// makes them omitted optional arguments.
 			object[] @params = new object[5] {sFilePath, Type.Missing, Type.Missing, Type.Missing, Type.Missing};
 
-			// The default value is overwritten on the next line. If Invoke throws, the method
-			// exits before returning, so this default is never returned.
-			GdPicturePro5.GdPictureStatus _ret_val = default(GdPicturePro5.GdPictureStatus);
 			// The call goes through reflection rather than a direct call so that the four trailing
 			// arguments can be passed as Type.Missing and the control applies its own defaults for
 			// them. A typed direct call would have to supply a string for each of them. The cast
 			// will throw if the control returns something that is not a GdPictureStatus.
-			_ret_val = (GdPicturePro5.GdPictureStatus) typeof(GdPicturePro5._Imaging).GetMethod("TwainPdfStart").Invoke(ocx, @params);
+			GdPicturePro5.GdPictureStatus _ret_val = (GdPicturePro5.GdPictureStatus) typeof(GdPicturePro5._Imaging).GetMethod("TwainPdfStart").Invoke(ocx, @params);
 			return _ret_val;
 		}
 		#endregion
