@@ -7,12 +7,11 @@ namespace GdPicturePro5
 	/// QueryInterface. Without an InterfaceType attribute a ComImport interface is treated as dual,
 	/// so early-bound calls go through the vtable in declaration order and the DispId values matter
 	/// only to late-bound IDispatch callers. Members may therefore only be added, removed or
-	/// reordered in step with the native layout. The 0x10 in TypeLibTypeAttribute is the
-	/// TypeLibTypeFlags.FHidden bit; it is descriptive metadata and does not change how calls are
-	/// made.
+	/// reordered in step with the native layout. The FHidden flag in TypeLibTypeAttribute is
+	/// descriptive metadata and does not change how calls are made.
 	/// </summary>
 	[global::System.Runtime.InteropServices.ComImport]
-	[global::System.Runtime.InteropServices.TypeLibTypeAttribute((short)0x10)]
+	[global::System.Runtime.InteropServices.TypeLibTypeAttribute(global::System.Runtime.InteropServices.TypeLibTypeFlags.FHidden)]
 	[global::System.Runtime.InteropServices.GuidAttribute("D54ECC4E-DDEF-4392-84FA-BD258E35F258")]
 	public interface GdViewer___v0
 	{

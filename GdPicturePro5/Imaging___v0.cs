@@ -11,12 +11,11 @@ namespace GdPicturePro5 {
     /// therefore does not shift any call. Changing a DispId does: it routes the call to whatever
     /// member the server has under the new number. The GUID must stay equal to the interface
     /// identifier in the server's type library, or the cast from the COM object to this interface
-    /// fails. The value 16 in TypeLibTypeAttribute is TypeLibTypeFlags.FHidden, copied from the
-    /// type library.
+    /// fails. The TypeLibTypeAttribute flag FHidden is copied from the type library.
     /// </summary>
     [GuidAttribute("7DF2666F-C1E8-4245-90A0-2EBCD2403DD0")]
     [InterfaceTypeAttribute(ComInterfaceType.InterfaceIsIDispatch)]
-    [TypeLibTypeAttribute(((short)(16)))]
+    [TypeLibTypeAttribute(TypeLibTypeFlags.FHidden)]
     [ComImport()]
     public interface Imaging___v0 {
         

@@ -5,12 +5,11 @@ namespace GdPicturePro5 {
     /// or casting the control to this interface fails at run time. There is no InterfaceType
     /// attribute, so the interface is treated as dual. Calls therefore go through vtable slots in
     /// the order the members are declared. Moving, inserting or removing a member shifts every
-    /// later slot, and calls then reach the wrong native method. TypeLibType 4304 combines the
-    /// Dispatchable, Dual, NonExtensible and Hidden flags of TypeLibTypeFlags.
+    /// later slot, and calls then reach the wrong native method.
     /// </summary>
     [System.Runtime.InteropServices.ComImport]
     [System.Runtime.InteropServices.Guid("B0DFDE80-1723-4791-AB69-E89E09188D79")]
-    [System.Runtime.InteropServices.TypeLibType(4304)]
+    [System.Runtime.InteropServices.TypeLibType(System.Runtime.InteropServices.TypeLibTypeFlags.FHidden | System.Runtime.InteropServices.TypeLibTypeFlags.FDual | System.Runtime.InteropServices.TypeLibTypeFlags.FNonExtensible | System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     public interface _GdViewerCnt {
         /// <summary>
         /// Every member has InternalCall because its body comes from the COM object, not from

@@ -12,7 +12,7 @@ namespace GdPicturePro5
     /// error.
     /// </summary>
     [GuidAttribute("FA9C5D3A-B693-4EFE-A4CF-7B5AC8CF25BA")]
-    [TypeLibType(((short)(4304)))]
+    [TypeLibType(TypeLibTypeFlags.FHidden | TypeLibTypeFlags.FDual | TypeLibTypeFlags.FNonExtensible | TypeLibTypeFlags.FDispatchable)]
     [ComImport()]
     public interface _Imaging
     {

@@ -3,10 +3,9 @@ namespace GdPicturePro5
     using System;
     using System.Runtime.InteropServices;
     /// <summary>
-    /// ClassInterfaceType 0 is None: no class interface is generated, and COM sees only the event
-    /// interface.
+    /// No class interface is generated, and COM sees only the event interface.
     /// </summary>
-    [System.Runtime.InteropServices.ClassInterfaceAttribute((System.Runtime.InteropServices.ClassInterfaceType)0)]
+    [System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
     public sealed class __GdViewerCnt_SinkHelper : __GdViewerCnt
     {
         /// <summary>

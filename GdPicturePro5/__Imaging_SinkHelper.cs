@@ -2,10 +2,10 @@ namespace GdPicturePro5
 {
     using System.Runtime.InteropServices;
     /// <summary>
-    /// ClassInterfaceType 0 is None, so COM reaches this object only through the event interface it
+    /// With no class interface, COM reaches this object only through the event interface it
     /// implements.
     /// </summary>
-    [System.Runtime.InteropServices.ClassInterfaceAttribute((System.Runtime.InteropServices.ClassInterfaceType)0)]
+    [System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None)]
     public sealed class __Imaging_SinkHelper : __Imaging
     {
         public int m_dwCookie;

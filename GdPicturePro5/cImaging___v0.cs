@@ -6,10 +6,10 @@ namespace GdPicturePro5 {
     /// <summary>
     /// The runtime binds this interface by vtable order, so members must stay in this order and
     /// keep these exact signatures. Inserting, removing or reordering a member shifts every later
-    /// slot, and calls would then land on the wrong native method. TypeLibType(16) is the hidden
-    /// flag, which keeps the interface out of type browsers.
+    /// slot, and calls would then land on the wrong native method. The FHidden flag keeps the
+    /// interface out of type browsers.
     /// </summary>
-    [TypeLibType(16)]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [Guid("FCA5A624-0F8C-4C28-9F43-81BF71A93697")]
     [ComImport()]
     public interface cImaging___v0 {
