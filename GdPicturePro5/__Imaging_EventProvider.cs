@@ -19,10 +19,8 @@ namespace GdPicturePro5
         /// </summary>
         private void Init()
         {
-            UCOMIConnectionPoint tmpConnectionPoint = null;
             Guid tmpIID = new Guid(0x15125bec, 0x8483, 0x4ae2, 0xbf, 0xe2, 0x7f, 0xaa, 0xf1, 0x44, 0x30, 0x56);
-            m_ConnectionPointContainer.FindConnectionPoint(ref tmpIID, out tmpConnectionPoint);
-            m_ConnectionPoint = (UCOMIConnectionPoint)tmpConnectionPoint;
+            m_ConnectionPointContainer.FindConnectionPoint(ref tmpIID, out m_ConnectionPoint);
             m_aEventSinkHelpers = new ArrayList();
         }
         public __Imaging_EventProvider(System.Object obj)
