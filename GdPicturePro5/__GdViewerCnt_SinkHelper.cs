@@ -158,13 +158,13 @@ namespace GdPicturePro5
             }
         }
         /// <summary>
-        /// Filenames is by ref, so the delegate may replace the array; index is passed by value.
+        /// Filenames is by ref, so the delegate may replace the array; nFilesCount is passed by value.
         /// </summary>
-        public void FilesDrop(ref System.Array Filenames, int index)
+        public void FilesDrop(ref System.Array Filenames, int nFilesCount)
         {
             if (m_FilesDropDelegate != null)
             {
-                m_FilesDropDelegate(ref Filenames, index);
+                m_FilesDropDelegate(ref Filenames, nFilesCount);
                 return;
             }
         }
@@ -215,11 +215,11 @@ namespace GdPicturePro5
         /// All three counters are passed by value, so nothing flows back to the component from this
         /// event.
         /// </summary>
-        public void DataReceived(int Index, int bAvailable, int BytesReceived)
+        public void DataReceived(int nPercentProgress, int nLeftToTransfer, int nTotalLength)
         {
             if (m_DataReceivedDelegate != null)
             {
-                m_DataReceivedDelegate(Index, bAvailable, BytesReceived);
+                m_DataReceivedDelegate(nPercentProgress, nLeftToTransfer, nTotalLength);
                 return;
             }
         }

@@ -179,13 +179,13 @@ namespace GdPicturePro5
             }
         }
         
-        public void FilesDrop(ref System.Array Filenames, System.Int32 Part)
+        public void FilesDrop(ref System.Array Filenames, System.Int32 nFilesCount)
         {
             if ((this.m_FilesDropDelegate != null))
             {
-                // Filenames goes by reference, so a handler may hand back a different array; Part
-                // is passed by value and changes to it are not seen by the control.
-                this.m_FilesDropDelegate(ref Filenames, Part);
+                // Filenames goes by reference, so a handler may hand back a different array;
+                // nFilesCount is passed by value and changes to it are not seen by the control.
+                this.m_FilesDropDelegate(ref Filenames, nFilesCount);
             }
         }
         
@@ -206,13 +206,13 @@ namespace GdPicturePro5
         }
         
         /// <summary>
-        /// Only the angle is passed on; the control gets nothing back from the handler.
+        /// Only the rotation is passed on; the control gets nothing back from the handler.
         /// </summary>
-        public void Rotation(GdPicturePro5.RotateFlipType angle)
+        public void Rotation(GdPicturePro5.RotateFlipType nRotation)
         {
             if ((this.m_RotationDelegate != null))
             {
-                this.m_RotationDelegate(angle);
+                this.m_RotationDelegate(nRotation);
             }
         }
         
@@ -233,14 +233,13 @@ namespace GdPicturePro5
         }
         
         /// <summary>
-        /// lib, subject and code are passed on by value just as they arrive; they are not checked
-        /// here.
+        /// The three counts are passed on by value just as they arrive; they are not checked here.
         /// </summary>
-        public void DataReceived(System.Int32 lib, System.Int32 subject, System.Int32 code)
+        public void DataReceived(System.Int32 nPercentProgress, System.Int32 nLeftToTransfer, System.Int32 nTotalLength)
         {
             if ((this.m_DataReceivedDelegate != null))
             {
-                this.m_DataReceivedDelegate(lib, subject, code);
+                this.m_DataReceivedDelegate(nPercentProgress, nLeftToTransfer, nTotalLength);
             }
         }
         
