@@ -60,8 +60,7 @@ namespace GdPictureStubs
                 using (FileStream stream = File.OpenRead(sFilePath))
                 using (Image image = Image.FromStream(stream))
                 {
-                    Bitmap copy = ToArgb(image);
-                    currentID = ImageStore.Add(copy);
+                    currentID = ImageStore.Add(ToArgb(image));
                     return currentID;
                 }
             }
@@ -94,7 +93,7 @@ namespace GdPictureStubs
         public GdPictureStatus Rotate(GdPicturePro5.RotateFlipType nRotation)
         {
             // The library's rotation values follow System.Drawing's.
-            Current.RotateFlip((System.Drawing.RotateFlipType)(int)nRotation);
+            Current.RotateFlip((System.Drawing.RotateFlipType)nRotation);
             return GdPictureStatus.OK;
         }
 
@@ -132,7 +131,7 @@ namespace GdPictureStubs
         {
             Bitmap image = Editable();
             using (Graphics g = Graphics.FromImage(image))
-            using (Font font = new Font(sFontName, nFontSize, (System.Drawing.FontStyle)(int)nFontStyle, GraphicsUnit.Pixel))
+            using (Font font = new Font(sFontName, nFontSize, (System.Drawing.FontStyle)nFontStyle, GraphicsUnit.Pixel))
             using (SolidBrush brush = new SolidBrush(Color.FromArgb((int)nColorARGB)))
             {
                 g.TextRenderingHint = bAntiAlias ? System.Drawing.Text.TextRenderingHint.AntiAlias : System.Drawing.Text.TextRenderingHint.SingleBitPerPixelGridFit;

@@ -25,10 +25,9 @@ namespace GdPictureStubs
 
             BinaryWriter writer = new BinaryWriter(stream);
             int tagCount = indexed ? 13 : 12;
-            int extra = 8 + 2 + tagCount * 12 + 4;
             // Values too long for an entry follow the directory: bits per sample, resolutions,
             // colour map, then the pixel strip.
-            int bitsOffset = extra;
+            int bitsOffset = 8 + 2 + tagCount * 12 + 4;
             int resolutionOffset = bitsOffset + (indexed ? 0 : 6);
             int colorMapOffset = resolutionOffset + 16;
             int colorMapLength = indexed ? 3 * (1 << bits) * 2 : 0;
