@@ -34,7 +34,7 @@ Public Class VcFileType
 
         ' File extensions
         Static extentions() As String = {"TIF", "PDF", "JPG", "BMP", "PNG", "GIF", _
-                                         "CLS", "CGM", "PLT", "PCX", "PDF", "DXF", "DWF", "GBR", "PS", "SVG", _
+                                         "CAL", "CGM", "PLT", "PCX", "PDF", "DXF", "DWF", "GBR", "PS", "SVG", _
                                          "EMF", "WMF"}
 
         ' Load File type strings

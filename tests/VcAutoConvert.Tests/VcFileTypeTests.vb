@@ -13,8 +13,8 @@ Public Class VcFileTypeTests
         For n As Integer = 0 To Names.Length - 1
             Assert.Equal(n, FileType.Index(Names(n)))
             Assert.Equal(Names(n), FileType(n))
-            ' Each name ends with its extension; only CALS names *.CAL and writes CLS.
-            If n <> 6 Then Assert.EndsWith("(*." & FileType.ExtByIndex(n) & ")", Names(n))
+            ' Each name ends with the extension that Convert writes.
+            Assert.EndsWith("(*." & FileType.ExtByIndex(n) & ")", Names(n))
         Next
         Assert.Equal("TIFF", FileType.FormatByName("Tagged Image File Format (*.TIF)"))
         Assert.Equal("PDFRASTER", FileType.FormatByIndex(1))
