@@ -126,7 +126,7 @@ Partial Public Class frm_Main
         num_Green.Value = Green
         num_Blue.Value = Blue
 
-        Color.FromArgb(CType(Alpha, Integer), CType(Red, Integer), CType(Green, Integer), CType(Blue, Integer))
+        Color.FromArgb(Alpha, Red, Green, Blue)
         '######################
         RegistrySubKey.Close()
 
