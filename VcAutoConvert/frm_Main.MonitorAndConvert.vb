@@ -476,6 +476,8 @@ Partial Public Class frm_Main
                 TempByte3 = 0
                 TempByte2 = 0
             Catch ex As Exception
+                ' The output may not have been written, so the source is kept.
+                KillFlag = False
                 EventLog1.WriteEntry("Fehler in VcAutoConvert Imaging für " & path & ": " & ex.ToString(), EventLogEntryType.Error)
                 gdPic.CloseImage(ImageID)
                 gdPic.CloseImage(LogoID)
@@ -513,7 +515,8 @@ Partial Public Class frm_Main
             ConvertProcess.Close()
             ConvertProcess = Nothing
         End If
-        ' Runs after either branch has finished with the source file.
+        ' Runs after either branch has finished with the source file; a failed imaging branch
+        ' has cleared KillFlag.
         If KillFlag Then
             Kill(path)
         End If

@@ -69,6 +69,11 @@ Public Class ConvertTests
         Using Page As Bitmap = ReadImage(Path.Combine(Output, "page.png"))
             Assert.Equal(New Size(120, 80), Page.Size)
         End Using
+        ' A file that fails to convert is kept.
+        Dim Broken As String = Path.Combine(Source, "broken.plt")
+        File.WriteAllText(Broken, "IN;SP1;PU0,0;PD100,100;")
+        Assert.True(WaitFor(Function() LogEntries().Any(Function(e) e.Contains("Fehler in VcAutoConvert Imaging für " & Broken))))
+        Assert.False(WaitFor(Function() Not File.Exists(Broken), 2))
 
         Form.cmd_Stop.PerformClick()
         MakeImage(Path.Combine(Source, "later.plt"), 120, 80)
