@@ -15,8 +15,8 @@ Partial Public Class frm_Main
     End Sub
 
     ''' <summary>
-    ''' Reads every setting from subkeys of HKEY_LOCAL_MACHINE. OpenSubKey returns Nothing for a
-    ''' missing key, so each subkey has to exist before the form loads. Debug is set False here, so
+    ''' Reads every setting from subkeys of HKEY_LOCAL_MACHINE; a first start creates the missing
+    ''' subkeys, and each value falls back to its default. Debug is set False here, so
     ''' the step dialogs in Convert appear only if it is set again later.
     ''' </summary>
     Private Sub frm_Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -36,6 +36,7 @@ Partial Public Class frm_Main
 
         '######################
         ' Überwachen
+        LocalMachine.CreateSubKey("software\\TALSAREN\\VcAutoConvert\\Monitor").Close()
         RegistrySubKey = LocalMachine.OpenSubKey("software\\TALSAREN\\VcAutoConvert\\Monitor")
         txt_Monitor.Text = CType(RegistrySubKey.GetValue("MonitorPath", System.Environment.GetFolderPath(System.Environment.SpecialFolder.Personal)), String)
         chk_Subdir.Checked = CType(RegistrySubKey.GetValue("CheckSubDirs", True), Boolean)
@@ -96,6 +97,7 @@ Partial Public Class frm_Main
 
         '######################
         ' Wasserzeichen
+        LocalMachine.CreateSubKey("software\\TALSAREN\\VcAutoConvert\\Watermark").Close()
         RegistrySubKey = LocalMachine.OpenSubKey("software\\TALSAREN\\VcAutoConvert\\Watermark")
         txt_Logo.Text = CType(RegistrySubKey.GetValue("Logo", Environment.GetFolderPath(Environment.SpecialFolder.MyPictures) & "\logo.tif"), String)
         chk_Watermark.Checked = CType(RegistrySubKey.GetValue("Watermark", True), Boolean)
@@ -133,6 +135,7 @@ Partial Public Class frm_Main
 
         '######################
         ' Ausgabeverzeichnis
+        LocalMachine.CreateSubKey("software\\TALSAREN\\VcAutoConvert\\Batch").Close()
         RegistrySubKey = LocalMachine.OpenSubKey("software\\TALSAREN\\VcAutoConvert\\Batch")
         txt_OutputDir.Text = CType(RegistrySubKey.GetValue("OutputDirectory", System.Environment.GetFolderPath(System.Environment.SpecialFolder.Personal)), String)
         '######################

@@ -117,9 +117,8 @@ Partial Public Class frm_Main
     Public Sub New()
         Dim type As Integer, Papertype As Integer
         Dim key As Microsoft.Win32.RegistryKey
-        ' The key must already exist under HKLM and be opened writable for the write-back below.
-        ' OpenSubKey returns Nothing when the key is missing, so the next call needs it present.
-        key = Microsoft.Win32.Registry.LocalMachine.OpenSubKey("software\\TALSAREN\\VcAutoConvert\\Convert", True)
+        ' Opened writable for the write-back below; a first start creates the key under HKLM.
+        key = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("software\\TALSAREN\\VcAutoConvert\\Convert")
         ' A missing value falls back to 0, so a first start uses the first format and the first
         ' paper size.
         type = CInt(key.GetValue("TargetFormat", 0)) 'Sichert TargetFormayt

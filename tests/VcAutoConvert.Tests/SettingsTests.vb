@@ -13,6 +13,8 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub FirstStartShowsTheDefaults()
+        ' No program key at all, as on a machine where the program has never run.
+        Microsoft.Win32.Registry.LocalMachine.DeleteSubKeyTree("software\TALSAREN", False)
         Using Form As frm_Main = StartForm()
             Assert.Equal(Environment.GetFolderPath(Environment.SpecialFolder.Personal), Form.txt_Monitor.Text)
             Assert.Equal("plt", Form.txt_Extension.Text)
